@@ -1,0 +1,100 @@
+''' <summary>
+''' Lets the user fill TempDistributionTable of ds1 with x values and cumulative probabilities,
+''' loaded from CSV files or typed into the grid.
+''' </summary>
+Public Class EmpiricalDistributionDialog
+
+    Public ds1 As DataSet1
+
+    Private Sub Dialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.DataGridView1.DataMember = "TempDistributionTable"
+        ' ds1 must be assigned before the form loads, or the grid gets no table to bind.
+        Me.DataGridView1.DataSource = Me.ds1
+    End Sub
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim fName As String
+            fName = OpenFileDialog1.FileName
+            If System.IO.File.Exists(fName) Then
+                ' Loading replaces every row, even when no line of the file parses.
+                Me.ds1.TempDistributionTable.Clear()
+                Dim sr As New System.IO.StreamReader(fName)
+                Dim data As String = ""
+                Dim separate() As String
+                Dim rowNumber As Integer
+                Dim xValue, frequency As Double
+                Dim sum, runningSum As Double
+                Dim xValues As List(Of Double) = New List(Of Double)
+                Dim frequencies As List(Of Double) = New List(Of Double)
+                sum = 0
+                runningSum = 0
+
+                Do While sr.Peek() <> -1
+                    data = sr.ReadLine()
+                    separate = Split(data, ",")
+                    'Test for empty string
+                    If Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
+                        xValues.Add(xValue)
+                        frequencies.Add(frequency)
+                        sum += frequency
+                    End If
+                Loop
+                sr.Close()
+
+                For rowNumber = 0 To xValues.Count - 1
+                    runningSum += frequencies(rowNumber)
+                    ' Histogram frequencies become running shares of their total, rounded to 3
+                    ' places: frequencies 2, 3, 5 give 0.2, 0.5, 1.0. Rows accumulate in file
+                    ' order, so x must ascend.
+                    Me.ds1.TempDistributionTable.AddTempDistributionTableRow(xValues(rowNumber), Math.Round(runningSum / sum, 3))
+                Next
+            Else
+                MsgBox("File Does Not Exist")
+            End If
+        End If
+
+    End Sub
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim frequency As Double
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim fName As String
+            fName = OpenFileDialog1.FileName
+            If System.IO.File.Exists(fName) Then
+                Me.ds1.TempDistributionTable.Clear()
+                Dim sr As New System.IO.StreamReader(fName)
+                Dim data As String = ""
+                Dim separate() As String
+                Dim xValue As Double
+
+                Do While sr.Peek() <> -1
+                    data = sr.ReadLine()
+                    separate = Split(data, ",")
+                    'Test for empty string
+                    If Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
+                        ' CDF values are stored as read, without normalising or rounding.
+                        Me.ds1.TempDistributionTable.AddTempDistributionTableRow(xValue, frequency)
+                    End If
+                Loop
+                sr.Close()
+
+            Else
+                MsgBox("File Does Not Exist")
+            End If
+        End If
+    End Sub
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Me.Close()
+
+    End Sub
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Close()
+
+    End Sub
+
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        MessageBox.Show("Error found in the input.")
+    End Sub
+End Class

@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents OutputBox As System.Windows.Forms.TextBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents SingleMachineBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet1 As ScEvaM2.DataSet1
+    Friend WithEvents SequenceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents SequencerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents FlowShopMeanView As System.Windows.Forms.DataGridView
+    Friend WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
+    Friend WithEvents FlowShopJobView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents FlowShopMachineView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents FlowShopSeqenceView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents FlowShopJobsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FlowShopMachinesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FlowShopMeanBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FlowShopVarianceView As System.Windows.Forms.DataGridView
+    Friend WithEvents FlowShopVarianceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FS_PopulateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FS_ReorderMachineButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FS_ReorderJobButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SplitContainer5 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer6 As System.Windows.Forms.SplitContainer
+    Friend WithEvents PM_JobsView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents PM_SequencesView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ParallelMachineSequenceView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ParallelMachineBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PMSequencesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MachineDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer7 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents JobShopMeanView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents JobShopVarianceView As System.Windows.Forms.DataGridView
+    Friend WithEvents SplitContainer8 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TabControl4 As System.Windows.Forms.TabControl
+    Friend WithEvents JS_SequencesTabPage As System.Windows.Forms.TabPage
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents JS_JobSequencesView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents JS_RoutingsTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents JS_JobRoutingsView As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip8 As System.Windows.Forms.ToolStrip
+    Friend WithEvents JS_PopulateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents JS_ReorderButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip9 As System.Windows.Forms.ToolStrip
+    Friend WithEvents JS_UpdateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip10 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents JS_SequenceView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents JobShopSequencesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JobShopRoutingsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JobShopMeanBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JobShopVarianceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents JobDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents PerformanceMeasureSelector As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents DiscountRateLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents DiscountRateTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SMnormButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SMmixButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SM_ReorderButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SingleMachineDataView As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents SM_UpdateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents FlowShopDistributionView As System.Windows.Forms.DataGridView
+    Friend WithEvents SplitContainer9 As System.Windows.Forms.SplitContainer
+    Friend WithEvents NameDataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MeanDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VarianceDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AssignmentDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NameDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MeanDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VarianceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WeightDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
