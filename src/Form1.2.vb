@@ -76,7 +76,7 @@ Partial Public Class Form1
         Loop Until compliteConfiguration
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 10000 ms, that is 10 seconds.
         My.Application.MinimumSplashScreenDisplayTime = 10000
         ' Every KnownColor value is stored as its Integer. UpdateSequencer reads colors(index + 1

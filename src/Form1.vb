@@ -121,10 +121,7 @@ Partial Public Class Form1
     ''' colorOffset and serialNumber start at 0 until they are set.
     ''' </summary>
     Dim colorOffset As Integer
-    ''' <summary>
-    ''' colors holds Nothing until a list is created and assigned to it.
-    ''' </summary>
-    Dim colors As Generic.List(Of Integer)
+    Dim colors As New Generic.List(Of Integer)
     Dim serialNumber As Integer
 
     ''' <summary>
@@ -144,5 +141,13 @@ Partial Public Class Form1
     Friend WithEvents MachineDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MachineDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    ''' <summary>
+    ''' Numbers the result that follows in the output box.
+    ''' </summary>
+    Private Sub MarkNumber()
+        serialNumber += 1
+        OutputBox.Text += "(" & serialNumber & ")" & vbCrLf
+    End Sub
 
 End Class

@@ -1,0 +1,112 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the real Form1 on a thread of its own, as the program shows it, and answers the modal
+''' dialogs it opens in the order the test queued them. Message boxes are answered OK and their
+''' texts kept in messages.
+''' </summary>
+Public Class Driver
+    Public form As ScEvaM2.Form1
+    Public ReadOnly messages As New List(Of String)
+    Private ReadOnly answers As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 20}
+
+    ''' <summary>
+    ''' Runs body on a new STA thread with a driver whose form was opened with the two
+    ''' configuration steps answered: machine configuration, then measure.
+    ''' </summary>
+    Public Shared Sub Run(ByVal config As String, ByVal measure As String, ByVal body As Action(Of Driver))
+        Run(config, measure, Sub(f)
+                             End Sub, body)
+    End Sub
+
+    ''' <summary>
+    ''' As Run, with setup filling the new form's tables before it shows them, as a user would
+    ''' have typed them.
+    ''' </summary>
+    Public Shared Sub Run(ByVal config As String, ByVal measure As String, ByVal setup As Action(Of ScEvaM2.Form1), ByVal body As Action(Of Driver))
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Dim d As New Driver
+                                Try
+                                    d.timer.Start()
+                                    d.Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)
+                                                                                 f.ListBox1.SelectedItem = config
+                                                                                 f.OK_Button.PerformClick()
+                                                                             End Sub)
+                                    d.Expect(Of ScEvaM2.ObjectiveDialog)(Sub(f)
+                                                                             f.ListBox1.SelectedItem = measure
+                                                                             f.OK_Button.PerformClick()
+                                                                         End Sub)
+                                    d.form = New ScEvaM2.Form1
+                                    setup(d.form)
+                                    d.form.Show()
+                                    Assert.Empty(d.answers)
+                                    body(d)
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    d.timer.Stop()
+                                    If d.form IsNot Nothing Then d.form.Dispose()
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Queues the answer to the next dialog of type T.</summary>
+    Public Sub Expect(Of T As Form)(ByVal answer As Action(Of T))
+        answers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) answer(CType(f, T))))
+    End Sub
+
+    Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = DialogResult.OK
+                Return
+            End If
+            If answers.Count > 0 AndAlso answers.Peek().Key.IsInstanceOfType(f) Then
+                answers.Dequeue().Value.Invoke(f)
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Clicks a toolbar button and checks that every queued dialog was answered.</summary>
+    Public Sub Click(ByVal button As ToolStripItem)
+        button.PerformClick()
+        Assert.Empty(answers)
+    End Sub
+
+    ''' <summary>Double-clicks a grid cell, as the grid raises it.</summary>
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+            .Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row)})
+        Assert.Empty(answers)
+    End Sub
+
+    ''' <summary>The expectations and variances in the output box, oldest first.</summary>
+    Public Function Results() As List(Of Double())
+        Dim list As New List(Of Double())
+        For Each match As Match In Regex.Matches(form.OutputBox.Text, "Expectation of\s+\[.*?\] = \[\s*(\S+) \]\s+Variance of\s+\[.*?\] = \[\s*(\S+) \]")
+            list.Add(New Double() {Double.Parse(match.Groups(1).Value, CultureInfo.InvariantCulture), Double.Parse(match.Groups(2).Value, CultureInfo.InvariantCulture)})
+        Next
+        Return list
+    End Function
+
+    ''' <summary>The newest expectation and variance in the output box.</summary>
+    Public Function Last() As Double()
+        Dim list As List(Of Double()) = Results()
+        Assert.NotEmpty(list)
+        Return list(list.Count - 1)
+    End Function
+End Class
