@@ -47,6 +47,7 @@ Public Class Driver
                                     setup(d.form)
                                     d.form.Show()
                                     Assert.Empty(d.answers)
+                                    d.Settle()
                                     body(d)
                                 Catch ex As Exception
                                     failure = ex
@@ -59,6 +60,21 @@ Public Class Driver
         t.Start()
         t.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grids bound to rows that were already there take their new row as current and
+    ''' begin a row on it; this ends that row unmade and puts the current cell on the first row.
+    ''' </summary>
+    Private Sub Settle()
+        For Each field As FieldInfo In GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim value As Object = field.GetValue(form)
+            If TypeOf value Is BindingSource Then CType(value, BindingSource).CancelEdit()
+            If TypeOf value Is DataGridView Then
+                Dim grid As DataGridView = CType(value, DataGridView)
+                If grid.RowCount > 1 AndAlso grid.CurrentCell IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(grid.CurrentCell.ColumnIndex)
+            End If
+        Next
     End Sub
 
     ''' <summary>Queues the answer to the next dialog of type T.</summary>
