@@ -14,6 +14,7 @@ Public Class Driver
     Public form As ScEvaM2.Form1
     Public ReadOnly messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly answering As New HashSet(Of Form)
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 20}
 
     ''' <summary>
@@ -69,7 +70,11 @@ Public Class Driver
     Private Sub Settle()
         For Each field As FieldInfo In GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim value As Object = field.GetValue(form)
-            If TypeOf value Is BindingSource Then CType(value, BindingSource).CancelEdit()
+            If TypeOf value Is BindingSource Then
+                For Each item As Object In CType(value, BindingSource).List.Cast(Of Object).ToList()
+                    If TypeOf item Is DataRowView AndAlso CType(item, DataRowView).IsNew Then CType(item, DataRowView).CancelEdit()
+                Next
+            End If
             If TypeOf value Is DataGridView Then
                 Dim grid As DataGridView = CType(value, DataGridView)
                 If grid.RowCount > 1 AndAlso grid.CurrentCell IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(grid.CurrentCell.ColumnIndex)
@@ -82,19 +87,25 @@ Public Class Driver
         answers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) answer(CType(f, T))))
     End Sub
 
+    ' Answers the newest modal form, from the message loop, so that an answer may open another
+    ' dialog; one that the test did not expect is cancelled and noted.
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = DialogResult.OK
-                Return
-            End If
-            If answers.Count > 0 AndAlso answers.Peek().Key.IsInstanceOfType(f) Then
-                answers.Dequeue().Value.Invoke(f)
-                Return
-            End If
-        Next
+        Dim f As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(o) o.Visible And o.Modal)
+        If f Is Nothing OrElse answering.Contains(f) Then Return
+        If f.GetType().Name = "MessageBoxForm" Then
+            messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            f.DialogResult = DialogResult.OK
+        ElseIf answers.Count > 0 AndAlso answers.Peek().Key.IsInstanceOfType(f) Then
+            Dim answer As Action(Of Form) = answers.Dequeue().Value
+            answering.Add(f)
+            f.BeginInvoke(Sub()
+                              answer(f)
+                              answering.Remove(f)
+                          End Sub)
+        Else
+            messages.Add("unexpected " & f.GetType().Name)
+            f.DialogResult = DialogResult.Cancel
+        End If
     End Sub
 
     ''' <summary>Clicks a toolbar button and checks that every queued dialog was answered.</summary>
