@@ -64,22 +64,37 @@ Public Class Driver
     End Sub
 
     ''' <summary>
-    ''' Mono's grids bound to rows that were already there take their new row as current and
-    ''' begin a row on it; this ends that row unmade and puts the current cell on the first row.
+    ''' Mono's grids take rows that were added behind them, and their own new row, badly: each grid
+    ''' of the shown form is bound anew.
     ''' </summary>
     Private Sub Settle()
         For Each field As FieldInfo In GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim value As Object = field.GetValue(form)
-            If TypeOf value Is BindingSource Then
-                For Each item As Object In CType(value, BindingSource).List.Cast(Of Object).ToList()
-                    If TypeOf item Is DataRowView AndAlso CType(item, DataRowView).IsNew Then CType(item, DataRowView).CancelEdit()
-                Next
-            End If
-            If TypeOf value Is DataGridView Then
-                Dim grid As DataGridView = CType(value, DataGridView)
-                If grid.RowCount > 1 AndAlso grid.CurrentCell IsNot Nothing Then grid.CurrentCell = grid.Rows(0).Cells(grid.CurrentCell.ColumnIndex)
-            End If
+            If field.FieldType Is GetType(DataGridView) Then Rebind(CType(field.GetValue(form), DataGridView))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills a grid's table as a user types its rows: the grid is bound anew and raises
+    ''' RowsAdded for them.
+    ''' </summary>
+    Public Shared Sub Seed(ByVal grid As DataGridView, ByVal fill As Action)
+        fill()
+        Rebind(grid)
+        Raise(grid, "OnRowsAdded", New DataGridViewRowsAddedEventArgs(0, grid.RowCount))
+    End Sub
+
+    ''' <summary>
+    ''' Binds a grid anew, its unfinished new row dropped, as Mono's grid shows a table's rows and
+    ''' columns only then.
+    ''' </summary>
+    Public Shared Sub Rebind(ByVal grid As DataGridView)
+        Dim source As BindingSource = TryCast(grid.DataSource, BindingSource)
+        If source Is Nothing Then Return
+        grid.DataSource = Nothing
+        For Each item As DataRowView In source.List.OfType(Of DataRowView).Where(Function(row) row.IsNew).ToList()
+            item.CancelEdit()
+        Next
+        grid.DataSource = source
     End Sub
 
     ''' <summary>Queues the answer to the next dialog of type T.</summary>
@@ -116,9 +131,13 @@ Public Class Driver
 
     ''' <summary>Double-clicks a grid cell, as the grid raises it.</summary>
     Public Sub DoubleClick(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row)})
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(column, row))
         Assert.Empty(answers)
+    End Sub
+
+    ''' <summary>Raises a grid's event through its protected On method, as the grid does.</summary>
+    Public Shared Sub Raise(ByVal grid As DataGridView, ByVal method As String, ByVal e As EventArgs)
+        GetType(DataGridView).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(grid, New Object() {e})
     End Sub
 
     ''' <summary>The expectations and variances in the output box, oldest first.</summary>
