@@ -223,6 +223,10 @@ Partial Public Class Form1
 
             End If
         Next
+        ' Mono's grid shows the table's new columns only once it is bound anew.
+        Dim source As Object = view.DataSource
+        view.DataSource = Nothing
+        view.DataSource = source
         view.Update()
         'updates the column header
         For index As Integer = 1 To DataSet1.FlowShopJobs.Rows.Count
@@ -370,6 +374,10 @@ Partial Public Class Form1
 
             End If
         Next
+        ' Mono's grid shows the table's new columns only once it is bound anew.
+        Dim source As Object = view.DataSource
+        view.DataSource = Nothing
+        view.DataSource = source
         view.Update()
         'updates the column header
         For index As Integer = 1 To DataSet1.JobShopRoutings.Rows.Count
