@@ -334,7 +334,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub FlowShopDistributionView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FlowShopDistributionView.CellDoubleClick
+    Private Sub FlowShopDistributionView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FlowShopDistributionView.CellDoubleClick, JobShopDistributionView.CellDoubleClick
         Dim view As DataGridView = sender
         ' Pending edits are committed first so the dialog parses the cell's current value.
         view.CommitEdit(Windows.Forms.DataGridViewDataErrorContexts.Commit)
@@ -359,8 +359,10 @@ Partial Public Class Form1
                 view.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = displayDialog.distribution
                 Dim cell1 As DataGridViewCell
                 Dim cell2 As DataGridViewCell
-                cell1 = FlowShopMeanView.Rows(e.RowIndex).Cells(e.ColumnIndex)
-                cell2 = FlowShopVarianceView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                ' The job shop's grid writes into the job shop's mean and variance tables.
+                Dim jobShop As Boolean = view Is JobShopDistributionView
+                cell1 = If(jobShop, JobShopMeanView, FlowShopMeanView).Rows(e.RowIndex).Cells(e.ColumnIndex)
+                cell2 = If(jobShop, JobShopVarianceView, FlowShopVarianceView).Rows(e.RowIndex).Cells(e.ColumnIndex)
                 ' With updateBack False the mean and variance cells are kept unless one of them is
                 ' empty or differs from the dialog value by more than 0.001 and the user then
                 ' answers Yes. Because OrElse and AndAlso short-circuit, VerifyUpdateDialog only
@@ -529,6 +531,61 @@ Partial Public Class Form1
 
         End If
 
+    End Sub
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        If Not JS_FinishEdit() Then Exit Sub
+        JS_Populate()
+        Dim instance As New JobShopData
+        If instance.readData(Me) = False Then
+            MsgBox("Input data is incomplete.")
+            Exit Sub
+        End If
+        ' As in the mixture run, missing distributions count as zero processing time once confirmed.
+        If instance.allDist = False Then
+            If MsgBox("Some processing time distributions are not specified." & vbCrLf & " Please confirm to assume zero processing time.", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
+        End If
+
+        Dim displayDialog As New ValueDialog("Simulation", "Number of Repetitions", 10000)
+        If displayDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim rep As Integer = displayDialog.value
+            Dim idL As New List(Of Double)
+            Dim valueL As New List(Of Double)
+            Dim probL As New List(Of Double)
+            For j As Integer = 0 To instance.m - 1
+                For i As Integer = 0 To instance.n - 1
+                    If instance.dist(j, i) = 9 Then
+                        Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(j, i).ToString, "Value ASC")
+                        For Each row As DataRow In rows
+                            idL.Add(row("ID"))
+                            valueL.Add(row("Value"))
+                            probL.Add(row("Probability"))
+                        Next
+                    End If
+                Next
+            Next
+            Dim numDist As Integer = idL.Count
+            ' One spare, zeroed row keeps dist(0, 0) valid when no operation uses code 9.
+            Dim dist(numDist, 2) As Double
+            For i As Integer = 0 To numDist - 1
+                dist(i, 0) = idL(i)
+                dist(i, 1) = valueL(i)
+                dist(i, 2) = probL(i)
+            Next
+
+            Try
+                Dim expectation, variance As Double
+                call_sim_js_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.jseq(0, 0), instance.mseq(0, 0),
+                    rep, instance.dist(0, 0), instance.arg1(0, 0), instance.arg2(0, 0), instance.id(0, 0), dist(0, 0), numDist)
+                If expectation = -1 And variance = -1 Then
+                    MsgBox("Deadlock detected. Please adjust sequencing and routing.")
+                    Exit Sub
+                End If
+                MarkNumber()
+                instance.outputSimulationResults(Me, expectation, variance, rep)
+            Catch ex As Exception
+                Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+            End Try
+        End If
     End Sub
 #End Region
 
