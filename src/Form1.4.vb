@@ -92,6 +92,21 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        ' The data are cleared as openProcedure clears them, then the problem is configured anew.
+        Call DataSet1.Clear()
+        Call deleteExtraColumns()
+        Call configureProblem()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(My.Application.Info.Title & " " & My.Application.Info.Version.ToString)
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMnormButton.Click
         If SM_FinishEdit() = False Then Exit Sub
 

@@ -68,10 +68,23 @@ Public Class Driver
     ''' of the shown form is bound anew.
     ''' </summary>
     Private Sub Settle()
-        For Each field As FieldInfo In GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If field.FieldType Is GetType(DataGridView) Then Rebind(CType(field.GetValue(form), DataGridView))
+        For Each grid As DataGridView In Fields(Of DataGridView)()
+            Rebind(grid)
         Next
     End Sub
+
+    ''' <summary>Drops the new rows that Mono's grids began on rows loaded behind them.</summary>
+    Public Sub DropNewRows()
+        For Each source As BindingSource In Fields(Of BindingSource)()
+            For Each item As DataRowView In source.List.OfType(Of DataRowView).Where(Function(row) row.IsNew).ToList()
+                item.CancelEdit()
+            Next
+        Next
+    End Sub
+
+    Private Function Fields(Of T)() As IEnumerable(Of T)
+        Return GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Select(Function(field) field.GetValue(form)).OfType(Of T)()
+    End Function
 
     ''' <summary>
     ''' Fills a grid's table as a user types its rows: the grid is bound anew and raises
@@ -102,6 +115,14 @@ Public Class Driver
         answers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) answer(CType(f, T))))
     End Sub
 
+    ''' <summary>Queues the answer to the next file dialog: the file at path.</summary>
+    Public Sub ExpectFile(ByVal dialog As FileDialog, ByVal path As String)
+        Expect(Of Form)(Sub(f)
+                            CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), ComboBox).Text = path
+                            CType(f.AcceptButton, Button).PerformClick()
+                        End Sub)
+    End Sub
+
     ' Answers the newest modal form, from the message loop, so that an answer may open another
     ' dialog; one that the test did not expect is cancelled and noted.
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
@@ -126,13 +147,13 @@ Public Class Driver
     ''' <summary>Clicks a toolbar button and checks that every queued dialog was answered.</summary>
     Public Sub Click(ByVal button As ToolStripItem)
         button.PerformClick()
-        Assert.Empty(answers)
+        Assert.True(answers.Count = 0, "A dialog was not shown; messages: " & String.Join(" | ", messages))
     End Sub
 
     ''' <summary>Double-clicks a grid cell, as the grid raises it.</summary>
     Public Sub DoubleClick(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
         Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(column, row))
-        Assert.Empty(answers)
+        Assert.True(answers.Count = 0, "A dialog was not shown; messages: " & String.Join(" | ", messages))
     End Sub
 
     ''' <summary>Raises a grid's event through its protected On method, as the grid does.</summary>
