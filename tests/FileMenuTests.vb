@@ -13,7 +13,8 @@ Public Class FileMenuTests
                                              End Sub)
     End Sub
 
-    ' Single-machine jobs and a flow shop of two machines and two jobs, one time empirical.
+    ' Single-machine jobs and a flow shop of two machines and two jobs, one time empirical; the
+    ' parallel machines and the job shop of their tests are added on their tabs.
     Private Shared Sub Problem(ByVal form As ScEvaM2.Form1)
         SingleMachineTests.ThreeJobs(form)
         form.DataSet1.FlowShopMachines.Rows.Add(1, "M1")
@@ -33,7 +34,7 @@ Public Class FileMenuTests
     End Function
 
     <Fact>
-    Public Sub SavedProblemOpensWithTheSameResultsAfterNew()
+    Public Sub SavedProblemOpensWithTheSameDataAndResultsAfterNew()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
         Driver.Run("Flow Shop", "Makespan", AddressOf Problem,
                    Sub(d)
@@ -44,7 +45,12 @@ Public Class FileMenuTests
                                row(2) = If(table Is d.form.DataSet1.FlowShopDistribution, "Gamma(2,1)", CObj(1))
                            Next
                        Next
+                       d.form.TabControl1.SelectedTab = d.form.TabPage2
+                       ParallelMachineTests.Assign(d)
+                       d.form.TabControl1.SelectedTab = d.form.TabPage6
+                       JobShopTests.Shop(d, {"J1", "J2"}, {"J2", "J1"}, {"M1", "M2"}, {"M2", "M1"})
                        Dim before As List(Of Double()) = Evaluate(d)
+                       Dim data As String = d.form.DataSet1.GetXml()
 
                        d.ExpectFile(d.form.SaveFileDialog1, path)
                        d.form.SaveToolStripMenuItem.PerformClick()
@@ -57,6 +63,10 @@ Public Class FileMenuTests
 
                        d.ExpectFile(d.form.OpenFileDialog1, path)
                        d.form.OpenToolStripMenuItem.PerformClick()
+                       Assert.Equal(data, d.form.DataSet1.GetXml())
+                       ' The parallel-machine and job-shop results of their tests need grids that
+                       ' Mono has not bound to rows read behind them; single machine and flow shop
+                       ' are evaluated again once the new rows it began are dropped.
                        d.DropNewRows()
                        Assert.Equal(before, Evaluate(d))
                    End Sub)

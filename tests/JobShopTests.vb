@@ -3,7 +3,7 @@ Public Class JobShopTests
     ' Machines M1, M2 with their sequences and jobs J1, J2 with their routings, typed into the two
     ' grids on their tabs; then <<< builds the tables, where every operation gets mean 2, variance 0.1 and the
     ' Normal distribution of those moments.
-    Private Shared Sub Shop(ByVal d As Driver, ByVal m1 As String(), ByVal m2 As String(), ByVal j1 As String(), ByVal j2 As String())
+    Public Shared Sub Shop(ByVal d As Driver, ByVal m1 As String(), ByVal m2 As String(), ByVal j1 As String(), ByVal j2 As String())
         Dim data As ScEvaM2.DataSet1 = d.form.DataSet1
         Driver.Seed(d.form.JS_JobSequencesView, Sub()
                                                     data.JobShopSequences.Rows.Add("M1")

@@ -15,7 +15,7 @@ Public Class ParallelMachineTests
     End Sub
 
     ' Assigns J1, J2 to Machine 1 and J3 to Machine 2, as a user does in the Assignment column.
-    Private Shared Sub Assign(ByVal d As Driver)
+    Public Shared Sub Assign(ByVal d As Driver)
         ThreeJobs(d)
         Dim jobs As DataGridView = d.form.PM_JobsView
         jobs.Focus()
