@@ -36,14 +36,7 @@ Public Class Driver
                                 Dim d As New Driver
                                 Try
                                     d.timer.Start()
-                                    d.Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)
-                                                                                 f.ListBox1.SelectedItem = config
-                                                                                 f.OK_Button.PerformClick()
-                                                                             End Sub)
-                                    d.Expect(Of ScEvaM2.ObjectiveDialog)(Sub(f)
-                                                                             f.ListBox1.SelectedItem = measure
-                                                                             f.OK_Button.PerformClick()
-                                                                         End Sub)
+                                    d.Configure(config, measure)
                                     d.form = New ScEvaM2.Form1
                                     setup(d.form)
                                     d.form.Show()
@@ -108,6 +101,18 @@ Public Class Driver
             item.CancelEdit()
         Next
         grid.DataSource = source
+    End Sub
+
+    ''' <summary>Queues the answers to the two configuration steps: machine configuration, then measure.</summary>
+    Public Sub Configure(ByVal config As String, ByVal measure As String)
+        Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)
+                                                   f.ListBox1.SelectedItem = config
+                                                   f.OK_Button.PerformClick()
+                                               End Sub)
+        Expect(Of ScEvaM2.ObjectiveDialog)(Sub(f)
+                                               f.ListBox1.SelectedItem = measure
+                                               f.OK_Button.PerformClick()
+                                           End Sub)
     End Sub
 
     ''' <summary>Queues the answer to the next dialog of type T.</summary>

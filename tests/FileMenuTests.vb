@@ -2,17 +2,6 @@ Imports System.IO
 
 Public Class FileMenuTests
 
-    Private Shared Sub Configure(ByVal d As Driver, ByVal config As String, ByVal measure As String)
-        d.Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)
-                                                     f.ListBox1.SelectedItem = config
-                                                     f.OK_Button.PerformClick()
-                                                 End Sub)
-        d.Expect(Of ScEvaM2.ObjectiveDialog)(Sub(f)
-                                                 f.ListBox1.SelectedItem = measure
-                                                 f.OK_Button.PerformClick()
-                                             End Sub)
-    End Sub
-
     ' Single-machine jobs and a flow shop of two machines and two jobs, one time empirical; the
     ' parallel machines and the job shop of their tests are added on their tabs.
     Private Shared Sub Problem(ByVal form As ScEvaM2.Form1)
@@ -56,7 +45,7 @@ Public Class FileMenuTests
                        d.form.SaveToolStripMenuItem.PerformClick()
                        Assert.True(File.Exists(path))
 
-                       Configure(d, "Flow Shop", "Makespan")
+                       d.Configure("Flow Shop", "Makespan")
                        d.form.NewToolStripMenuItem.PerformClick()
                        Assert.Equal(0, d.form.DataSet1.Tables.Cast(Of DataTable).Sum(Function(t) t.Rows.Count))
                        Assert.Equal(1, d.form.DataSet1.FlowShopMean.Columns.Count)
