@@ -166,8 +166,8 @@ Partial Public Class Form1
         Try
             ' And, not AndAlso, so every grid is still committed after one fails. The result is
             ' false if any commit fails.
-            success = success And PM_JobsView.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            success = success And PM_SequencesView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(PM_JobsView, DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(PM_SequencesView, DataGridViewDataErrorContexts.Commit)
             Me.ParallelMachineBindingSource.EndEdit()
             Me.PMSequencesBindingSource.EndEdit()
             Return success
@@ -324,11 +324,11 @@ Partial Public Class Form1
         Dim success As Boolean = True
         Try
             ' And is used so all five grids commit even after an earlier one fails.
-            success = success And JobShopMeanView.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            success = success And JobShopVarianceView.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            success = success And JobShopDistributionView.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            success = success And JS_JobRoutingsView.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            success = success And JS_JobSequencesView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(JobShopMeanView, DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(JobShopVarianceView, DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(JobShopDistributionView, DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(JS_JobRoutingsView, DataGridViewDataErrorContexts.Commit)
+            success = success And CommitEdit(JS_JobSequencesView, DataGridViewDataErrorContexts.Commit)
             Me.JobShopMeanBindingSource.EndEdit()
             Me.JobShopVarianceBindingSource.EndEdit()
             Me.JobShopDistributionBindingSource.EndEdit()

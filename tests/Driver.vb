@@ -27,8 +27,7 @@ Public Class Driver
     End Sub
 
     ''' <summary>
-    ''' As Run, with setup filling the new form's tables before it shows them, as a user would
-    ''' have typed them.
+    ''' As Run, with setup filling the shown form's tables, as a user would type them.
     ''' </summary>
     Public Shared Sub Run(ByVal config As String, ByVal measure As String, ByVal setup As Action(Of ScEvaM2.Form1), ByVal body As Action(Of Driver))
         Dim failure As Exception = Nothing
@@ -38,10 +37,9 @@ Public Class Driver
                                     d.timer.Start()
                                     d.Configure(config, measure)
                                     d.form = New ScEvaM2.Form1
-                                    setup(d.form)
                                     d.form.Show()
                                     Assert.Empty(d.answers)
-                                    d.Settle()
+                                    setup(d.form)
                                     body(d)
                                 Catch ex As Exception
                                     failure = ex
@@ -54,53 +52,6 @@ Public Class Driver
         t.Start()
         t.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
-    End Sub
-
-    ''' <summary>
-    ''' Mono's grids take rows that were added behind them, and their own new row, badly: each grid
-    ''' of the shown form is bound anew.
-    ''' </summary>
-    Private Sub Settle()
-        For Each grid As DataGridView In Fields(Of DataGridView)()
-            Rebind(grid)
-        Next
-    End Sub
-
-    ''' <summary>Drops the new rows that Mono's grids began on rows loaded behind them.</summary>
-    Public Sub DropNewRows()
-        For Each source As BindingSource In Fields(Of BindingSource)()
-            For Each item As DataRowView In source.List.OfType(Of DataRowView).Where(Function(row) row.IsNew).ToList()
-                item.CancelEdit()
-            Next
-        Next
-    End Sub
-
-    Private Function Fields(Of T)() As IEnumerable(Of T)
-        Return GetType(ScEvaM2.Form1).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Select(Function(field) field.GetValue(form)).OfType(Of T)()
-    End Function
-
-    ''' <summary>
-    ''' Fills a grid's table as a user types its rows: the grid is bound anew and raises
-    ''' RowsAdded for them.
-    ''' </summary>
-    Public Shared Sub Seed(ByVal grid As DataGridView, ByVal fill As Action)
-        fill()
-        Rebind(grid)
-        Raise(grid, "OnRowsAdded", New DataGridViewRowsAddedEventArgs(0, grid.RowCount))
-    End Sub
-
-    ''' <summary>
-    ''' Binds a grid anew, its unfinished new row dropped, as Mono's grid shows a table's rows and
-    ''' columns only then.
-    ''' </summary>
-    Public Shared Sub Rebind(ByVal grid As DataGridView)
-        Dim source As BindingSource = TryCast(grid.DataSource, BindingSource)
-        If source Is Nothing Then Return
-        grid.DataSource = Nothing
-        For Each item As DataRowView In source.List.OfType(Of DataRowView).Where(Function(row) row.IsNew).ToList()
-            item.CancelEdit()
-        Next
-        grid.DataSource = source
     End Sub
 
     ''' <summary>Queues the answers to the two configuration steps: machine configuration, then measure.</summary>

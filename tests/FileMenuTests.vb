@@ -53,10 +53,6 @@ Public Class FileMenuTests
                        d.ExpectFile(d.form.OpenFileDialog1, path)
                        d.form.OpenToolStripMenuItem.PerformClick()
                        Assert.Equal(data, d.form.DataSet1.GetXml())
-                       ' The parallel-machine and job-shop results of their tests need grids that
-                       ' Mono has not bound to rows read behind them; single machine and flow shop
-                       ' are evaluated again once the new rows it began are dropped.
-                       d.DropNewRows()
                        Assert.Equal(before, Evaluate(d))
                    End Sub)
         File.Delete(path)

@@ -5,15 +5,11 @@ Public Class JobShopTests
     ' Normal distribution of those moments.
     Public Shared Sub Shop(ByVal d As Driver, ByVal m1 As String(), ByVal m2 As String(), ByVal j1 As String(), ByVal j2 As String())
         Dim data As ScEvaM2.DataSet1 = d.form.DataSet1
-        Driver.Seed(d.form.JS_JobSequencesView, Sub()
-                                                    data.JobShopSequences.Rows.Add("M1")
-                                                    data.JobShopSequences.Rows.Add("M2")
-                                                End Sub)
+        data.JobShopSequences.Rows.Add("M1")
+        data.JobShopSequences.Rows.Add("M2")
         d.form.TabControl4.SelectedTab = d.form.JS_RoutingsTabPage
-        Driver.Seed(d.form.JS_JobRoutingsView, Sub()
-                                                   data.JobShopRoutings.Rows.Add(Nothing, "J1")
-                                                   data.JobShopRoutings.Rows.Add(Nothing, "J2")
-                                               End Sub)
+        data.JobShopRoutings.Rows.Add(Nothing, "J1")
+        data.JobShopRoutings.Rows.Add(Nothing, "J2")
         d.form.TabControl4.SelectedTab = d.form.JS_SequencesTabPage
         For Each pair As Object() In {New Object() {data.JobShopSequences.Rows(0), 1, m1}, New Object() {data.JobShopSequences.Rows(1), 1, m2},
                                       New Object() {data.JobShopRoutings.Rows(0), 2, j1}, New Object() {data.JobShopRoutings.Rows(1), 2, j2}}
@@ -21,8 +17,6 @@ Public Class JobShopTests
                 pair(0)(pair(1) + k) = pair(2)(k)
             Next
         Next
-        Driver.Rebind(d.form.JS_JobSequencesView)
-        Driver.Rebind(d.form.JS_JobRoutingsView)
         d.Click(d.form.JS_PopulateButton)
         For j As Integer = 0 To 1
             For i As Integer = 1 To 2

@@ -5,13 +5,9 @@ Public Class ParallelMachineTests
     Private Shared Sub ThreeJobs(ByVal d As Driver)
         d.form.PM_NumOfMach.Text = "2"
         d.Click(d.form.SetupPM)
-        Driver.Rebind(d.form.PM_SequencesView)
-        Driver.Seed(d.form.PM_JobsView, Sub()
-                                            d.form.DataSet1.ParallelMachine.Rows.Add("J1", 3, 1, DBNull.Value, "Normal(3,1)")
-                                            d.form.DataSet1.ParallelMachine.Rows.Add("J2", 5, 1, DBNull.Value, "Normal(5,1)")
-                                            d.form.DataSet1.ParallelMachine.Rows.Add("J3", 4, 2, DBNull.Value, "Normal(4,1.41421356)")
-                                        End Sub)
-        Driver.Rebind(d.form.PM_SequencesView)
+        d.form.DataSet1.ParallelMachine.Rows.Add("J1", 3, 1, DBNull.Value, "Normal(3,1)")
+        d.form.DataSet1.ParallelMachine.Rows.Add("J2", 5, 1, DBNull.Value, "Normal(5,1)")
+        d.form.DataSet1.ParallelMachine.Rows.Add("J3", 4, 2, DBNull.Value, "Normal(4,1.41421356)")
     End Sub
 
     ' Assigns J1, J2 to Machine 1 and J3 to Machine 2, as a user does in the Assignment column.
@@ -88,7 +84,7 @@ Public Class ParallelMachineTests
     Public Sub NoMachinesIsIncompleteInput()
         Driver.Run("Parallel Machine", "Makespan",
                    Sub(d)
-                       Driver.Seed(d.form.PM_JobsView, Sub() d.form.DataSet1.ParallelMachine.Rows.Add("J1", 3, 1))
+                       d.form.DataSet1.ParallelMachine.Rows.Add("J1", 3, 1)
                        d.Click(d.form.ToolStripButton3)
                        Assert.Equal(New String() {"Input data is incomplete."}, d.messages)
                        Assert.Empty(d.Results())

@@ -86,4 +86,67 @@ Public Class SingleMachineTests
                    End Sub)
     End Sub
 
+    ' Types a row into the grid's "*" row as a user does: each cell made current, edited and
+    ' ended; an empty value leaves its cell untouched.
+    Private Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values As String())
+        Dim row As Integer = grid.RowCount - 1
+        For column As Integer = 0 To values.Length - 1
+            If values(column) = "" Then Continue For
+            grid.CurrentCell = grid(column, row)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(column)
+            grid.EndEdit()
+        Next
+    End Sub
+
+    Private Shared Function Jobs(ByVal d As Driver) As String
+        Return String.Join(";", d.form.DataSet1.SingleMachine.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Take(4))))
+    End Function
+
+    <Fact>
+    Public Sub RowTypedIntoTheNewRowIsKept()
+        Driver.Run("Single Machine", "TCT (Total Completion Time)", Sub(f) f.DataSet1.SingleMachine.Rows.Add(1, "A", 4, 1),
+                   Sub(d)
+                       Dim grid As DataGridView = d.form.SingleMachineDataView
+                       Assert.Equal(2, grid.RowCount)
+                       TypeRow(grid, "2", "B", "2", "0.5")
+                       grid.CurrentCell = grid(0, 0)
+                       Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
+                       Assert.Equal(3, grid.RowCount)
+                       d.Click(d.form.SMnormButton)
+                       Assert.Equal(New Double() {10, 4.5}, d.Last())
+                   End Sub)
+    End Sub
+
+    ' A row without a Name that is ended in the "*" row goes to DataError and stays current, to be
+    ' completed; one that is left by a click on another row goes to DataError and is dropped.
+    <Fact>
+    Public Sub RowWithoutNameGoesToDataError()
+        Driver.Run("Single Machine", "TCT (Total Completion Time)", Sub(f) f.DataSet1.SingleMachine.Rows.Add(1, "A", 4, 1),
+                   Sub(d)
+                       Dim grid As DataGridView = d.form.SingleMachineDataView
+                       Dim errors As String() = {"Error happened Commit", "Commit error"}
+                       TypeRow(grid, "2", "", "2", "0.5")
+                       grid.CurrentCell = grid(0, 2)
+                       Application.DoEvents()
+                       Assert.Equal(errors, d.messages)
+                       Assert.Equal(1, grid.CurrentCell.RowIndex)
+                       grid.CurrentCell = grid(1, 1)
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = "B"
+                       grid.EndEdit()
+                       grid.CurrentCell = grid(0, 2)
+                       Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
+
+                       d.messages.Clear()
+                       TypeRow(grid, "3", "", "1", "1")
+                       Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(0, 0, False)
+                       Driver.Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0))
+                       Assert.Equal(errors, d.messages)
+                       Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
+                       Assert.Equal(3, grid.RowCount)
+                       Assert.Equal(0, grid.CurrentCell.RowIndex)
+                   End Sub)
+    End Sub
+
 End Class
