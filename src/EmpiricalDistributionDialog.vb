@@ -8,9 +8,10 @@ Public Class EmpiricalDistributionDialog
 
     Private Sub Dialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.DataGridView1.DataMember = "TempDistributionTable"
-        ' ds1 must be assigned before the form loads, or the grid gets no table to bind.
-        Me.DataGridView1.DataSource = Me.ds1
+        ' ds1 must be assigned before the form loads, or the grid gets no table to bind. Through a
+        ' BindingSource, Mono keeps the table, and the grid's "*" row can be driven (MonoNewRow).
+        Me.DataGridView1.DataSource = New BindingSource(Me.ds1, "TempDistributionTable")
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then MonoNewRow.Drive(DataGridView1, AddressOf DataGridView1_DataError)
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then

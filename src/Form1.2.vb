@@ -104,18 +104,8 @@ Partial Public Class Form1
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         ' Mono sizes an empty ToolStripTextBox to 1 pixel: the box keeps its designed width.
         PM_NumOfMach.TextBox.MinimumSize = New Size(50, 0)
-        ' Mono's DataGridView mishandles the "*" row of a bound grid (AddNew twice, row ended after one
-        ' cell, extra row on commit), so that row is driven here instead.
         For Each g As DataGridView In New DataGridView() {SingleMachineDataView, PM_JobsView, PM_SequencesView, FlowShopMachineView, FlowShopJobView, JS_JobSequencesView, JS_JobRoutingsView}
-            Dim bs As BindingSource = CType(g.DataSource, BindingSource)
-            AddHandler g.RowEnter, AddressOf MonoNewRow_RowEnter
-            ' The selection follows every move of the current cell: AllowNew is on again.
-            AddHandler g.SelectionChanged, Sub(s, a) bs.ResetAllowNew()
-            AddHandler g.CellBeginEdit, AddressOf MonoNewRow_CellBeginEdit
-            AddHandler g.MouseDown, AddressOf MonoNewRow_MouseDown
-            ' Committing a pending row raises ItemAdded again; Mono's grid would add an extra row for it.
-            AddHandler CType(bs.List, DataView).Table.RowChanging, Sub(s, a) If a.Action = DataRowAction.Add AndAlso bs.Count > 0 AndAlso CType(bs(bs.Count - 1), DataRowView).Row Is a.Row Then bs.RaiseListChangedEvents = False
-            AddHandler CType(bs.List, DataView).Table.RowChanged, Sub(s, a) bs.RaiseListChangedEvents = True
+            MonoNewRow.Drive(g, AddressOf DataGridView1_DataError)
         Next
         ' Mono's grid shows the columns added to its table, and drops those removed, only once it is
         ' bound anew, and paints the headers given to them after that only once it is painted anew; it
@@ -131,54 +121,25 @@ Partial Public Class Form1
                                        End Sub
             Call g.Handle.ToString()
         Next
+        ' Mono ends the edit of a cell only after SequenceView_CellValueChanged has moved the cell's
+        ' row away, and fails there: a position chosen in a sequence grid is written once its edit is
+        ' cancelled.
+        For Each g As DataGridView In New DataGridView() {SingleMachineSequenceView, ParallelMachineSequenceView, FlowShopSeqenceView, JS_SequenceView}
+            Dim view As DataGridView = g
+            AddHandler g.CellValidating, Sub(s, a)
+                                             If a.ColumnIndex <> 0 OrElse Not view.IsCurrentCellInEditMode Then Exit Sub
+                                             a.Cancel = True
+                                             view.BeginInvoke(New MethodInvoker(Sub()
+                                                                                    view.CancelEdit()
+                                                                                    view(0, a.RowIndex).Value = a.FormattedValue
+                                                                                End Sub))
+                                         End Sub
+        Next
         ' Mono's grid raises no RowsAdded for the rows of its table.
         AddHandler ParallelMachineBindingSource.ListChanged, Sub(s, a) If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then PM_JobsView_RowsAdded(PM_JobsView, New DataGridViewRowsAddedEventArgs(a.NewIndex, 1))
         AddHandler JobShopSequencesBindingSource.ListChanged, Sub(s, a) If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then JS_JobSequencesView_RowsAdded(JS_JobSequencesView, New DataGridViewRowsAddedEventArgs(a.NewIndex, 1))
         AddHandler JobShopRoutingsBindingSource.ListChanged, Sub(s, a) If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then JS_JobRoutingsView_RowsAdded(JS_JobRoutingsView, New DataGridViewRowsAddedEventArgs(a.NewIndex, 1))
     End Sub
-
-    ' The current cell moves onto the "*" row: keep Mono's own new-row code out of this move (AllowNew
-    ' off until the selection follows it), commit the row just left, as Windows does, and make the "*"
-    ' row current (Mono may have moved on to the last row of the table).
-    Private Sub MonoNewRow_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
-        Dim g As DataGridView = CType(sender, DataGridView), bs As BindingSource = CType(g.DataSource, BindingSource)
-        If e.RowIndex <> g.NewRowIndex Then Exit Sub
-        bs.RaiseListChangedEvents = False : bs.AllowNew = False : bs.RaiseListChangedEvents = True
-        Dim row As Integer = If(MonoNewRow_Commit(g), e.RowIndex, bs.Count - 1)
-        If g.CurrentCell.RowIndex <> row Then g.BeginInvoke(New MethodInvoker(Sub() g.CurrentCell = g(e.ColumnIndex, row)))
-    End Sub
-
-    ' The first edit in the "*" row: add the pending row now and edit that row instead.
-    Private Sub MonoNewRow_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-        Dim g As DataGridView = CType(sender, DataGridView), bs As BindingSource = CType(g.DataSource, BindingSource)
-        If e.RowIndex < bs.Count Then Exit Sub
-        e.Cancel = True
-        bs.AddNew()
-        g.CurrentCell = g(e.ColumnIndex, bs.Count - 1)
-        g.BeginEdit(True)
-    End Sub
-
-    ' A click on another row of the table commits the pending row first, as Mono would throw on it
-    ' there; a row that the table refuses is dropped.
-    Private Sub MonoNewRow_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
-        Dim g As DataGridView = CType(sender, DataGridView), bs As BindingSource = CType(g.DataSource, BindingSource)
-        Dim row As Integer = g.HitTest(e.X, e.Y).RowIndex
-        If row < 0 OrElse row >= bs.Count - 1 OrElse Not CType(bs(bs.Count - 1), DataRowView).IsNew Then Exit Sub
-        g.EndEdit()
-        If Not MonoNewRow_Commit(g) Then bs.CancelEdit()
-    End Sub
-
-    ' Commits the pending row; a row that its table refuses goes to DataError.
-    Private Function MonoNewRow_Commit(ByVal g As DataGridView) As Boolean
-        Dim bs As BindingSource = CType(g.DataSource, BindingSource)
-        Try
-            bs.EndEdit()
-            Return True
-        Catch ex As Exception
-            DataGridView1_DataError(g, New DataGridViewDataErrorEventArgs(ex, g.CurrentCell.ColumnIndex, bs.Count - 1, DataGridViewDataErrorContexts.Commit))
-            Return False
-        End Try
-    End Function
 
     Private Sub loadDll()
         Dim param1, param2, param3 As Double

@@ -54,6 +54,21 @@ Public Class Driver
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    ''' <summary>
+    ''' Types a row into the grid's "*" row as a user does: each cell made current, edited and
+    ''' ended; an empty value leaves its cell untouched.
+    ''' </summary>
+    Public Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values As String())
+        Dim row As Integer = grid.RowCount - 1
+        For column As Integer = 0 To values.Length - 1
+            If values(column) = "" Then Continue For
+            grid.CurrentCell = grid(column, row)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(column)
+            grid.EndEdit()
+        Next
+    End Sub
+
     ''' <summary>Queues the answers to the two configuration steps: machine configuration, then measure.</summary>
     Public Sub Configure(ByVal config As String, ByVal measure As String)
         Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)

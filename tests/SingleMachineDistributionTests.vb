@@ -54,8 +54,8 @@ Public Class SingleMachineDistributionTests
                    End Sub)
     End Sub
 
-    ' Job A is Exponential(2); job B gets an empirical distribution of the values 1, 2, 3 from
-    ' the distribution dialog's Empirical choice.
+    ' Job A is Exponential(2); job B gets an empirical distribution of the values 1, 2, 3, typed
+    ' into the empirical editor of the distribution dialog's Empirical choice.
     <Fact>
     Public Sub ExponentialAndEmpiricalJobsFollowTheirArguments()
         Driver.Run("Single Machine", "TWT (Total Weighted Tardiness)",
@@ -72,9 +72,10 @@ Public Class SingleMachineDistributionTests
                                                                    f.OK_Button.PerformClick()
                                                                End Sub)
                        d.Expect(Of ScEvaM2.EmpiricalDistributionDialog)(Sub(f)
-                                                                            f.ds1.TempDistributionTable.AddTempDistributionTableRow(1, 0.2)
-                                                                            f.ds1.TempDistributionTable.AddTempDistributionTableRow(2, 0.5)
-                                                                            f.ds1.TempDistributionTable.AddTempDistributionTableRow(3, 1)
+                                                                            Driver.TypeRow(f.DataGridView1, "1", "0.2")
+                                                                            Driver.TypeRow(f.DataGridView1, "2", "0.5")
+                                                                            Driver.TypeRow(f.DataGridView1, "3", "1")
+                                                                            f.DataGridView1.CurrentCell = f.DataGridView1(0, 3)
                                                                             f.Button3.PerformClick()
                                                                         End Sub)
                        d.Expect(Of ScEvaM2.VerifyUpdateDialog)(Sub(f) f.Yes_Button.PerformClick())

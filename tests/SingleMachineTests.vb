@@ -50,7 +50,11 @@ Public Class SingleMachineTests
                        Assert.False(d.form.SingleMachineDataView.Enabled)
                        Dim order As DataGridView = d.form.SingleMachineSequenceView
                        Assert.Equal("B", order.Rows(1).Cells(1).Value)
-                       order.Rows(1).Cells(0).Value = 1
+                       order.CurrentCell = order(0, 1)
+                       order.BeginEdit(True)
+                       CType(order.EditingControl, ComboBox).SelectedIndex = 0
+                       order.EndEdit()
+                       Application.DoEvents()
                        Assert.Equal("B", order.Rows(0).Cells(1).Value)
                        d.Click(d.form.SM_UpdateButton)
                        Assert.True(d.form.SingleMachineDataView.Enabled)
@@ -86,19 +90,6 @@ Public Class SingleMachineTests
                    End Sub)
     End Sub
 
-    ' Types a row into the grid's "*" row as a user does: each cell made current, edited and
-    ' ended; an empty value leaves its cell untouched.
-    Private Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values As String())
-        Dim row As Integer = grid.RowCount - 1
-        For column As Integer = 0 To values.Length - 1
-            If values(column) = "" Then Continue For
-            grid.CurrentCell = grid(column, row)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = values(column)
-            grid.EndEdit()
-        Next
-    End Sub
-
     Private Shared Function Jobs(ByVal d As Driver) As String
         Return String.Join(";", d.form.DataSet1.SingleMachine.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Take(4))))
     End Function
@@ -109,7 +100,7 @@ Public Class SingleMachineTests
                    Sub(d)
                        Dim grid As DataGridView = d.form.SingleMachineDataView
                        Assert.Equal(2, grid.RowCount)
-                       TypeRow(grid, "2", "B", "2", "0.5")
+                       Driver.TypeRow(grid, "2", "B", "2", "0.5")
                        grid.CurrentCell = grid(0, 0)
                        Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
                        Assert.Equal(3, grid.RowCount)
@@ -126,7 +117,7 @@ Public Class SingleMachineTests
                    Sub(d)
                        Dim grid As DataGridView = d.form.SingleMachineDataView
                        Dim errors As String() = {"Error happened Commit", "Commit error"}
-                       TypeRow(grid, "2", "", "2", "0.5")
+                       Driver.TypeRow(grid, "2", "", "2", "0.5")
                        grid.CurrentCell = grid(0, 2)
                        Application.DoEvents()
                        Assert.Equal(errors, d.messages)
@@ -139,7 +130,7 @@ Public Class SingleMachineTests
                        Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
 
                        d.messages.Clear()
-                       TypeRow(grid, "3", "", "1", "1")
+                       Driver.TypeRow(grid, "3", "", "1", "1")
                        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(0, 0, False)
                        Driver.Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0))
                        Assert.Equal(errors, d.messages)
