@@ -104,6 +104,7 @@ Partial Public Class Form1
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         ' Mono sizes an empty ToolStripTextBox to 1 pixel: the box keeps its designed width.
         PM_NumOfMach.TextBox.MinimumSize = New Size(50, 0)
+        ' The "*" row of the grids that a user types rows into is driven by MonoNewRow.
         For Each g As DataGridView In New DataGridView() {SingleMachineDataView, PM_JobsView, PM_SequencesView, FlowShopMachineView, FlowShopJobView, JS_JobSequencesView, JS_JobRoutingsView}
             MonoNewRow.Drive(g, AddressOf DataGridView1_DataError)
         Next
@@ -121,9 +122,12 @@ Partial Public Class Form1
                                        End Sub
             Call g.Handle.ToString()
         Next
+        ' Mono paints a header that updateColumnHeader gives anew only once its grid is painted anew.
+        AddHandler FlowShopJobView.CellValueChanged, Sub(s, a) Array.ForEach(New Control() {FlowShopMeanView, FlowShopVarianceView, FlowShopDistributionView}, Sub(c) c.Invalidate())
+        AddHandler JS_JobRoutingsView.CellValueChanged, Sub(s, a) Array.ForEach(New Control() {JobShopMeanView, JobShopVarianceView, JobShopDistributionView}, Sub(c) c.Invalidate())
         ' Mono ends the edit of a cell only after SequenceView_CellValueChanged has moved the cell's
         ' row away, and fails there: a position chosen in a sequence grid is written once its edit is
-        ' cancelled.
+        ' cancelled, and the grid takes the focus back from the list it was chosen in.
         For Each g As DataGridView In New DataGridView() {SingleMachineSequenceView, ParallelMachineSequenceView, FlowShopSeqenceView, JS_SequenceView}
             Dim view As DataGridView = g
             AddHandler g.CellValidating, Sub(s, a)
@@ -131,6 +135,7 @@ Partial Public Class Form1
                                              a.Cancel = True
                                              view.BeginInvoke(New MethodInvoker(Sub()
                                                                                     view.CancelEdit()
+                                                                                    view.Focus()
                                                                                     view(0, a.RowIndex).Value = a.FormattedValue
                                                                                 End Sub))
                                          End Sub
