@@ -109,15 +109,22 @@ Partial Public Class Form1
             MonoNewRow.Drive(g, AddressOf DataGridView1_DataError)
         Next
         ' Mono's grid shows the columns added to its table, and drops those removed, only once it is
-        ' bound anew, and paints the headers given to them after that only once it is painted anew; it
-        ' binds anew when its handle is made, the first time its tab is shown, and so drops the headers
-        ' given to its columns before: the grids get their handles now.
+        ' bound anew (the other columns keep what the program gave them), and paints the headers given
+        ' after that only once it is painted anew; it binds anew when its handle is made, the first
+        ' time its tab is shown, and so drops the headers given before: the grids get their handles now.
         For Each g As DataGridView In New DataGridView() {FlowShopMeanView, FlowShopVarianceView, FlowShopDistributionView, PM_SequencesView, JobShopMeanView, JobShopVarianceView, JobShopDistributionView, JS_JobRoutingsView, JS_JobSequencesView}
             Dim bs As BindingSource = CType(g.DataSource, BindingSource), grid As DataGridView = g
             AddHandler bs.ListChanged, Sub(s, a)
                                            If a.ListChangedType < ComponentModel.ListChangedType.PropertyDescriptorAdded Then Exit Sub
+                                           Dim before As New Dictionary(Of String, DataGridViewColumn)
+                                           For Each c As DataGridViewColumn In grid.Columns
+                                               before(c.Name) = c
+                                           Next
                                            grid.DataSource = Nothing
                                            grid.DataSource = bs
+                                           For Each c As DataGridViewColumn In grid.Columns
+                                               If before.ContainsKey(c.Name) Then c.HeaderText = before(c.Name).HeaderText : c.ReadOnly = before(c.Name).ReadOnly : c.SortMode = before(c.Name).SortMode
+                                           Next
                                            grid.BeginInvoke(New MethodInvoker(AddressOf grid.Invalidate))
                                        End Sub
             Call g.Handle.ToString()

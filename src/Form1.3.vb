@@ -64,6 +64,9 @@ Partial Public Class Form1
             ' With no rows in the grid or in the table, there is nothing to compare, so the
             ' columns are left alone.
             If FlowShopJobView.Created = False Or FlowShopJobView.RowCount = 0 Or DataSet1.FlowShopJobs.Rows.Count = 0 Then Exit Sub
+            ' Mono also raises RowsRemoved when the grid's rows are reset (AcceptChanges in
+            ' openProcedure): only a removal after which the grid shows the table's rows is a user's.
+            If FlowShopJobsBindingSource.Count <> .RowCount - 1 Then Exit Sub
             Dim activeStages As New List(Of String)
             'produce list of job names
             For aRowIndex As Integer = 0 To .RowCount - 2

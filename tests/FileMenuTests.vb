@@ -53,6 +53,7 @@ Public Class FileMenuTests
                        d.ExpectFile(d.form.OpenFileDialog1, path)
                        d.form.OpenToolStripMenuItem.PerformClick()
                        Assert.Equal(data, d.form.DataSet1.GetXml())
+                       Assert.Equal("J2", d.form.FlowShopMeanView.Columns(2).HeaderText)
                        Assert.Equal(before, Evaluate(d))
                    End Sub)
         File.Delete(path)

@@ -101,6 +101,8 @@ Public Class FlowShopTests
                        Assert.Equal("Uniform(1,3)", d.form.DataSet1.FlowShopDistribution.Rows(1)(2))
                        Assert.Equal(2.0, d.form.DataSet1.FlowShopMean.Rows(1)(2))
                        Assert.Equal(0.333, d.form.DataSet1.FlowShopVariance.Rows(1)(2))
+                       d.form.FlowShopJobsBindingSource.RemoveAt(0)
+                       Assert.Equal({"Machine", "Jx"}, d.form.FlowShopMeanView.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
                    End Sub)
     End Sub
 
