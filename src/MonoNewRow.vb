@@ -51,7 +51,7 @@ Module MonoNewRow
         ' validates the grid when its form is activated anew, on a control that holds the grid).
         AddHandler g.Validated, Sub(s, e)
                                     Dim active As Control = g.FindForm().ActiveControl
-                                    If active Is g OrElse active.Contains(g) OrElse Not pending() Then Exit Sub
+                                    If active Is Nothing OrElse active Is g OrElse active.Contains(g) OrElse Not pending() Then Exit Sub
                                     g.EndEdit()
                                     commit()
                                 End Sub
