@@ -69,6 +69,14 @@ Public Class Driver
         Next
     End Sub
 
+    ''' <summary>Lets the form's message loop run what the program handed it to run later.</summary>
+    Public Shared Sub Pump()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
     ''' <summary>Queues the answers to the two configuration steps: machine configuration, then measure.</summary>
     Public Sub Configure(ByVal config As String, ByVal measure As String)
         Expect(Of ScEvaM2.MachineConfigDialog)(Sub(f)

@@ -54,7 +54,7 @@ Public Class SingleMachineTests
                        order.BeginEdit(True)
                        CType(order.EditingControl, ComboBox).SelectedIndex = 0
                        order.EndEdit()
-                       Application.DoEvents()
+                       Driver.Pump()
                        Assert.Equal("B", order.Rows(0).Cells(1).Value)
                        d.Click(d.form.SM_UpdateButton)
                        Assert.True(d.form.SingleMachineDataView.Enabled)
@@ -119,7 +119,7 @@ Public Class SingleMachineTests
                        Dim errors As String() = {"Error happened Commit", "Commit error"}
                        Driver.TypeRow(grid, "2", "", "2", "0.5")
                        grid.CurrentCell = grid(0, 2)
-                       Application.DoEvents()
+                       Driver.Pump()
                        Assert.Equal(errors, d.messages)
                        Assert.Equal(1, grid.CurrentCell.RowIndex)
                        grid.CurrentCell = grid(1, 1)
