@@ -55,6 +55,13 @@ Module MonoNewRow
                                     g.EndEdit()
                                     commit()
                                 End Sub
+        ' A cell of the pending row that does not parse makes Mono's EndEdit commit the row, which
+        ' throws when its table refuses it: the row is committed here first, or else dropped.
+        AddHandler g.DataError, Sub(s, e)
+                                    If Not g.IsCurrentCellInEditMode OrElse Not pending() OrElse e.RowIndex <> bs.Count - 1 OrElse commit() Then Exit Sub
+                                    g.CancelEdit()
+                                    bs.CancelEdit()
+                                End Sub
         ' Committing a pending row raises ItemAdded again; Mono's grid would add an extra row for it.
         AddHandler CType(bs.List, DataView).Table.RowChanging, Sub(s, e) If e.Action = DataRowAction.Add AndAlso pending() AndAlso CType(bs(bs.Count - 1), DataRowView).Row Is e.Row Then bs.RaiseListChangedEvents = False
         AddHandler CType(bs.List, DataView).Table.RowChanged, Sub(s, e) bs.RaiseListChangedEvents = True

@@ -38,6 +38,7 @@ Public Class Driver
                                     d.Configure(config, measure)
                                     d.form = New ScEvaM2.Form1
                                     d.form.Show()
+                                    Pump()
                                     Assert.Empty(d.answers)
                                     setup(d.form)
                                     body(d)
@@ -63,6 +64,7 @@ Public Class Driver
         For column As Integer = 0 To values.Length - 1
             If values(column) = "" Then Continue For
             grid.CurrentCell = grid(column, row)
+            Pump()
             grid.BeginEdit(True)
             grid.EditingControl.Text = values(column)
             grid.EndEdit()

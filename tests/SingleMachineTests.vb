@@ -110,7 +110,8 @@ Public Class SingleMachineTests
     End Sub
 
     ' A row without a Name that is ended in the "*" row goes to DataError and stays current, to be
-    ' completed; one that is left by a click on another row goes to DataError and is dropped.
+    ' completed; one that is left by a click on another row, or whose cell does not parse, goes to
+    ' DataError and is dropped.
     <Fact>
     Public Sub RowWithoutNameGoesToDataError()
         Driver.Run("Single Machine", "TCT (Total Completion Time)", Sub(f) f.DataSet1.SingleMachine.Rows.Add(1, "A", 4, 1),
@@ -137,6 +138,16 @@ Public Class SingleMachineTests
                        Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
                        Assert.Equal(3, grid.RowCount)
                        Assert.Equal(0, grid.CurrentCell.RowIndex)
+
+                       d.messages.Clear()
+                       grid.CurrentCell = grid(0, 2)
+                       Driver.Pump()
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = "x"
+                       grid.CurrentCell = grid(1, 2)
+                       Driver.Pump()
+                       Assert.Equal(errors.Concat(errors), d.messages)
+                       Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
                    End Sub)
     End Sub
 
