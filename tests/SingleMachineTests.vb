@@ -140,11 +140,7 @@ Public Class SingleMachineTests
                        Assert.Equal(0, grid.CurrentCell.RowIndex)
 
                        d.messages.Clear()
-                       grid.CurrentCell = grid(0, 2)
-                       Driver.Pump()
-                       grid.BeginEdit(True)
-                       grid.EditingControl.Text = "x"
-                       grid.CurrentCell = grid(1, 2)
+                       Driver.TypeRow(grid, "x")
                        Driver.Pump()
                        Assert.Equal(errors.Concat(errors), d.messages)
                        Assert.Equal("1 A 4 1;2 B 2 0.5", Jobs(d))
