@@ -147,4 +147,33 @@ Public Class SingleMachineTests
                    End Sub)
     End Sub
 
+    ' A row begun in the "*" row and left with no value, by a click on another row or for the "*"
+    ' row, is dropped, as Windows drops it.
+    <Fact>
+    Public Sub NewRowLeftWithoutValueIsDropped()
+        Driver.Run("Single Machine", "TCT (Total Completion Time)", Sub(f) f.DataSet1.SingleMachine.Rows.Add(1, "A", 4, 1),
+                   Sub(d)
+                       Dim grid As DataGridView = d.form.SingleMachineDataView
+                       grid.CurrentCell = grid(3, 1)
+                       Driver.Pump()
+                       grid.BeginEdit(True)
+                       Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(1, 0, False)
+                       Driver.Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0))
+                       Driver.Pump()
+                       Assert.Empty(d.messages)
+                       Assert.Equal("1 A 4 1", Jobs(d))
+                       Assert.Equal(2, grid.RowCount)
+                       Assert.Equal(0, grid.CurrentCell.RowIndex)
+
+                       grid.CurrentCell = grid(1, 1)
+                       Driver.Pump()
+                       grid.BeginEdit(True)
+                       grid.CurrentCell = grid(1, 2)
+                       Driver.Pump()
+                       Assert.Empty(d.messages)
+                       Assert.Equal("1 A 4 1", Jobs(d))
+                       Assert.Equal(2, grid.RowCount)
+                   End Sub)
+    End Sub
+
 End Class
