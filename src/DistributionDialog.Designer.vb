@@ -113,7 +113,7 @@ Partial Class DistributionDialog
         'arg2Label
         '
         Me.arg2Label.AutoSize = True
-        Me.arg2Label.Font = New System.Drawing.Font("Symbol", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.arg2Label.Font = New System.Drawing.Font("Symbol", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
         Me.arg2Label.Location = New System.Drawing.Point(141, 116)
         Me.arg2Label.Name = "arg2Label"
         Me.arg2Label.Size = New System.Drawing.Size(0, 13)

@@ -111,8 +111,10 @@ Public Class DistributionDialog
                     Exit Sub
                 End If
             Catch ex As Exception
-                ' Errors are only logged, so the previous mean and variance are shown and kept.
+                ' Errors are logged, and NaN is shown and returned in place of the mean and variance.
                 Console.WriteLine(ex.Message & vbNewLine & ex.StackTrace)
+                mean = Double.NaN
+                variance = Double.NaN
             End Try
             ' Values are rounded to three decimals for display and for the caller, e.g. 1.23456
             ' becomes 1.235.
@@ -249,5 +251,6 @@ Public Class DistributionDialog
             Next
             updateDescription()
         End If
+        dialog.Dispose()
     End Sub
 End Class

@@ -20,7 +20,6 @@ Public Class EmpiricalDistributionDialog
             If System.IO.File.Exists(fName) Then
                 ' Loading replaces every row, even when no line of the file parses.
                 Me.ds1.TempDistributionTable.Clear()
-                Dim sr As New System.IO.StreamReader(fName)
                 Dim data As String = ""
                 Dim separate() As String
                 Dim rowNumber As Integer
@@ -31,17 +30,20 @@ Public Class EmpiricalDistributionDialog
                 sum = 0
                 runningSum = 0
 
-                Do While sr.Peek() <> -1
-                    data = sr.ReadLine()
-                    separate = Split(data, ",")
-                    'Test for empty string
-                    If Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
-                        xValues.Add(xValue)
-                        frequencies.Add(frequency)
-                        sum += frequency
-                    End If
-                Loop
-                sr.Close()
+                Using sr As New System.IO.StreamReader(fName)
+                    Do While sr.Peek() <> -1
+                        data = sr.ReadLine()
+                        separate = Split(data, ",")
+                        ' Lines that are empty or lack the comma are skipped.
+                        If separate.Length > 1 AndAlso Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
+                            xValues.Add(xValue)
+                            frequencies.Add(frequency)
+                            sum += frequency
+                        End If
+                    Loop
+                End Using
+                ' Frequencies that sum to zero give no shares, and the table stays empty.
+                If sum = 0 Then Exit Sub
 
                 For rowNumber = 0 To xValues.Count - 1
                     runningSum += frequencies(rowNumber)
@@ -63,21 +65,21 @@ Public Class EmpiricalDistributionDialog
             fName = OpenFileDialog1.FileName
             If System.IO.File.Exists(fName) Then
                 Me.ds1.TempDistributionTable.Clear()
-                Dim sr As New System.IO.StreamReader(fName)
                 Dim data As String = ""
                 Dim separate() As String
                 Dim xValue As Double
 
-                Do While sr.Peek() <> -1
-                    data = sr.ReadLine()
-                    separate = Split(data, ",")
-                    'Test for empty string
-                    If Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
-                        ' CDF values are stored as read, without normalising or rounding.
-                        Me.ds1.TempDistributionTable.AddTempDistributionTableRow(xValue, frequency)
-                    End If
-                Loop
-                sr.Close()
+                Using sr As New System.IO.StreamReader(fName)
+                    Do While sr.Peek() <> -1
+                        data = sr.ReadLine()
+                        separate = Split(data, ",")
+                        ' Lines that are empty or lack the comma are skipped.
+                        If separate.Length > 1 AndAlso Double.TryParse(separate(0), xValue) AndAlso Double.TryParse(separate(1), frequency) Then
+                            ' CDF values are stored as read, without normalising or rounding.
+                            Me.ds1.TempDistributionTable.AddTempDistributionTableRow(xValue, frequency)
+                        End If
+                    Loop
+                End Using
 
             Else
                 MsgBox("File Does Not Exist")

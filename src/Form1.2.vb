@@ -225,6 +225,15 @@ Partial Public Class Form1
         view.Enabled = True
     End Sub
 
+    ' Every section reorders through the one Sequencer table, so a reorder still open in another
+    ' section is written back first, as its Update button does.
+    Private Sub updatePendingReorder()
+        If SM_UpdateButton.Enabled Then SM_UpdateButton_Click(SM_UpdateButton, EventArgs.Empty)
+        If PM_UpdateButton.Enabled Then PM_UpdateButton_Click(PM_UpdateButton, EventArgs.Empty)
+        If FS_UpdateButton.Enabled Then FlowShopUpdateButton_Click(FS_UpdateButton, EventArgs.Empty)
+        If JS_UpdateButton.Enabled Then JS_UpdateButton_Click(JS_UpdateButton, EventArgs.Empty)
+    End Sub
+
 #Region "Flow Shop Data Management"
     Private Sub freezeFlowShop()
         FS_ReorderMachineButton.Enabled = False
@@ -524,8 +533,9 @@ Partial Public Class Form1
     End Function
 
     Private Sub SM_ReorderButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SM_ReorderButton.Click
-        SM_ReorderButton.Enabled = False
         If Not SM_FinishEdit() Then Exit Sub
+        updatePendingReorder()
+        SM_ReorderButton.Enabled = False
         ' Edits are committed first so UpdateSequencer reads current Position values. The data
         ' grid stays frozen so positions cannot change until Update.
         freezeView(SingleMachineDataView)

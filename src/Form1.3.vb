@@ -7,6 +7,7 @@ Partial Public Class Form1
     Private Sub FS_ReorderMachineButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FS_ReorderMachineButton.Click
         ' If the commit fails, nothing is frozen and the sequencer is left unchanged.
         If FS_FinishEdit() = False Then Exit Sub
+        updatePendingReorder()
         Call freezeFlowShop()
         ' This remembers which table is being reordered. The update button flushes the sequencer
         ' into it.
@@ -16,6 +17,7 @@ Partial Public Class Form1
     End Sub
     Private Sub FS_ReorderJobButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FS_ReorderJobButton.Click
         If FS_FinishEdit() = False Then Exit Sub
+        updatePendingReorder()
         Call freezeFlowShop()
         reSeq_FlowShop = DataSet1.FlowShopJobs
         Me.UpdateSequencer(DataSet1.FlowShopJobs, FS_PositionComboBoxColumn)
@@ -181,6 +183,8 @@ Partial Public Class Form1
     End Function
     Private Sub PM_ReorderButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PM_ReorderButton.Click
         If PM_FinishEdit() = False Then Exit Sub
+        If IsNothing(PM_SequencesView.CurrentRow) Then Exit Sub
+        updatePendingReorder()
         PM_ReorderButton.Enabled = False
         'Update each view and load sequence and current machine, start with jobsview
         freezeView(PM_JobsView)
@@ -356,6 +360,7 @@ Partial Public Class Form1
             If IsNothing(JS_JobRoutingsView.CurrentRow) Then Exit Sub
             If JS_JobRoutingsView.CurrentRow.Index > JS_JobRoutingsView.RowCount - 2 Then Exit Sub
         End If
+        updatePendingReorder()
         JS_ReorderButton.Enabled = False
         JS_UpdateButton.Enabled = True
         ' The tab is locked so SelectedIndex stays fixed until the update, which relies on it.

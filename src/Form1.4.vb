@@ -162,8 +162,9 @@ Partial Public Class Form1
             data.outputNormalResults(Me, expectation, variance)
 
         Catch ex As System.Exception
-            ' Calculation errors go only to the console, and no result is shown.
+            ' Calculation errors go to the console and to the user, and no result is shown.
             Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -243,6 +244,7 @@ Partial Public Class Form1
 
         Catch ex As System.Exception
             Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -273,6 +275,7 @@ Partial Public Class Form1
 
         Catch ex As System.Exception
             Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -389,7 +392,7 @@ Partial Public Class Form1
             data.outputNormalResults(Me, expectation, variance)
 
         Catch ex As System.Exception
-            ' Unlike the other calculations, job shop errors are also shown to the user.
+            ' Job shop errors are shown to the user with their stack trace and source.
             MsgBox(ex.Message & vbCr & ex.StackTrace & vbCr & ex.Source)
             Console.WriteLine(ex.Message & "\n" & ex.StackTrace & "\n" & ex.Source & "\n")
         End Try
@@ -490,6 +493,7 @@ Partial Public Class Form1
 
         Catch ex As System.Exception
             Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+            MsgBox(ex.Message)
         End Try
 
         ' The busy form is closed after the Try block, so it also closes when an exception has

@@ -86,6 +86,7 @@ Partial Public Class Form1
                 instance.outputSimulationResults(Me, expectation, variance, rep)
             Catch ex As Exception
                 Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -166,6 +167,7 @@ Partial Public Class Form1
                 instance.outputMixtureResults(Me, expectation, variance, ncomp)
             Catch ex As Exception
                 Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                MsgBox(ex.Message)
             End Try
             ' This runs after the Try, so the busy form closes whether or not the calculation
             ' threw.
@@ -232,6 +234,7 @@ Partial Public Class Form1
                 instance.outputSimulationResults(Me, expectation, variance, rep)
             Catch ex As Exception
                 Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -326,6 +329,7 @@ Partial Public Class Form1
                     instance.outputMixtureResults(Me, expectation, variance, ncomp)
                 Catch ex As Exception
                     Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                    MsgBox(ex.Message)
                 End Try
                 ' This runs after the Try, so the busy form closes on both success and a caught
                 ' exception.
@@ -438,6 +442,7 @@ Partial Public Class Form1
                 instance.outputSimulationResults(Me, expectation, variance, rep)
             Catch ex As Exception
                 Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -523,6 +528,7 @@ Partial Public Class Form1
                     instance.outputMixtureResults(Me, expectation, variance, ncomp)
                 Catch ex As Exception
                     Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                    MsgBox(ex.Message)
                 End Try
                 ' Close sits after the Try so the busy form also closes when an exception was
                 ' caught.
@@ -584,6 +590,7 @@ Partial Public Class Form1
                 instance.outputSimulationResults(Me, expectation, variance, rep)
             Catch ex As Exception
                 Console.WriteLine(ex.Message & "\n" & ex.StackTrace)
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub

@@ -71,13 +71,14 @@ Public Class FileMenuTests
     End Sub
 
     ' The empirical editor, opened from the distribution dialog: a histogram file becomes
-    ' cumulative shares, a CDF file is kept as read, and Cancel keeps the stored rows.
+    ' cumulative shares, a CDF file is kept as read, a line without a comma is skipped, and
+    ' Cancel keeps the stored rows.
     <Fact>
     Public Sub EmpiricalEditorLoadsHistogramAndCdfFiles()
         Dim histogram As String = Path.GetTempFileName()
         Dim cdf As String = Path.GetTempFileName()
-        File.WriteAllText(histogram, "1,2" & vbLf & "2,3" & vbLf & "3,5" & vbLf)
-        File.WriteAllText(cdf, "4,0.25" & vbLf & "6,1" & vbLf)
+        File.WriteAllText(histogram, "1,2" & vbLf & "2,3" & vbLf & "7" & vbLf & "3,5" & vbLf)
+        File.WriteAllText(cdf, "4,0.25" & vbLf & "5" & vbLf & "6,1" & vbLf)
         Driver.Run("Single Machine", "TCT (Total Completion Time)",
                    Sub(f) f.DataSet1.SingleMachine.Rows.Add(1, "A"),
                    Sub(d)

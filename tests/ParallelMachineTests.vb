@@ -39,6 +39,22 @@ Public Class ParallelMachineTests
                        Assert.Equal("Machine 1,J2,J1,;Machine 2,J3,,", Sequences(d))
                        d.Click(d.form.ToolStripButton3)
                        Assert.Equal(New Double() {17, 7}, d.Last())
+                       ' With no current machine row Reorder does nothing; a reorder begun in the job
+                       ' shop writes back the one still open here.
+                       d.form.PM_SequencesView.CurrentCell = Nothing
+                       d.Click(d.form.PM_ReorderButton)
+                       Assert.True(d.form.PM_JobsView.Enabled And d.form.PM_ReorderButton.Enabled)
+                       d.form.PM_SequencesView.CurrentCell = d.form.PM_SequencesView.Rows(0).Cells(0)
+                       d.Click(d.form.PM_ReorderButton)
+                       d.form.ParallelMachineSequenceView.Rows(1).Cells(0).Value = 1
+                       d.form.TabControl1.SelectedTab = d.form.TabPage6
+                       JobShopTests.Shop(d, {"J1", "J2"}, {"J2", "J1"}, {"M1", "M2"}, {"M2", "M1"})
+                       d.form.JS_JobSequencesView.CurrentCell = d.form.JS_JobSequencesView.Rows(1).Cells(0)
+                       d.Click(d.form.JS_ReorderButton)
+                       d.form.TabControl1.SelectedTab = d.form.TabPage2
+                       d.Click(d.form.PM_UpdateButton)
+                       Assert.Equal("Machine 1,J1,J2,;Machine 2,J3,,", Sequences(d))
+                       Assert.Equal(New Object() {"M2", "J2", "J1"}, d.form.DataSet1.JobShopSequences.Rows(1).ItemArray.Take(3).ToArray())
                    End Sub)
     End Sub
 

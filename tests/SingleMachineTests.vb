@@ -46,6 +46,14 @@ Public Class SingleMachineTests
     Public Sub ReorderMovesBToTheFront()
         Driver.Run("Single Machine", "TCT (Total Completion Time)", AddressOf ThreeJobs,
                    Sub(d)
+                       ' A cell that does not commit keeps the data grid and Reorder as they were.
+                       Dim grid As DataGridView = d.form.SingleMachineDataView
+                       grid.CurrentCell = grid(2, 0)
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = "abc"
+                       d.Click(d.form.SM_ReorderButton)
+                       Assert.True(grid.Enabled And d.form.SM_ReorderButton.Enabled)
+                       grid.CancelEdit()
                        d.Click(d.form.SM_ReorderButton)
                        Assert.False(d.form.SingleMachineDataView.Enabled)
                        Dim order As DataGridView = d.form.SingleMachineSequenceView
