@@ -22,7 +22,6 @@ Public Class FlowShopData
     ''' arrays may be partly filled by then.
     ''' </summary>
     Public Function readData(ByRef form As Form1) As Boolean
-        Dim pms As System.Collections.Generic.List(Of Double)
         ' Array index j follows machine Position and k follows job Position, not table row order.
         Dim machines() As DataRow = form.DataSet1.FlowShopMachines.Select("", "Position ASC")
         Dim jobs() As DataRow = form.DataSet1.FlowShopJobs.Select("", "Position ASC")
@@ -49,9 +48,6 @@ Public Class FlowShopData
         ReDim arg2(m - 1, n - 1)
         ReDim id(m - 1, n - 1)
 
-        pms = New System.Collections.Generic.List(Of Double)
-        Dim xValues As System.Collections.Generic.List(Of Double) = New System.Collections.Generic.List(Of Double)
-        Dim frequency As System.Collections.Generic.List(Of Double) = New System.Collections.Generic.List(Of Double)
         ReDim seq(n - 1)
         ReDim indexList(n - 1)
         For i = 0 To n - 1

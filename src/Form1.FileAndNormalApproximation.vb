@@ -284,32 +284,32 @@ Partial Public Class Form1
         Do While (DataSet1.PMSequences.Columns.Count > 1)
             ' Removing index 1 repeatedly shifts the later columns down until only column 0 is
             ' left. JobShopRoutings keeps its first two columns.
-            DataSet1.PMSequences.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.PMSequences.Columns.RemoveAt(1)
         Loop
 
         Do While (DataSet1.FlowShopMean.Columns.Count > 1)
-            DataSet1.FlowShopMean.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.FlowShopMean.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.FlowShopVariance.Columns.Count > 1)
-            DataSet1.FlowShopVariance.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.FlowShopVariance.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.FlowShopDistribution.Columns.Count > 1)
-            DataSet1.FlowShopDistribution.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.FlowShopDistribution.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.JobShopMean.Columns.Count > 1)
-            DataSet1.JobShopMean.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.JobShopMean.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.JobShopVariance.Columns.Count > 1)
-            DataSet1.JobShopVariance.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.JobShopVariance.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.JobShopDistribution.Columns.Count > 1)
-            DataSet1.JobShopDistribution.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.JobShopDistribution.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.JobShopSequences.Columns.Count > 1)
-            DataSet1.JobShopSequences.Columns.RemoveAt(CType(1, Integer))
+            DataSet1.JobShopSequences.Columns.RemoveAt(1)
         Loop
         Do While (DataSet1.JobShopRoutings.Columns.Count > 2)
-            DataSet1.JobShopRoutings.Columns.RemoveAt(CType(2, Integer))
+            DataSet1.JobShopRoutings.Columns.RemoveAt(2)
         Loop
     End Sub
 

@@ -6,9 +6,7 @@ Partial Public Class Form1
         ' A failed finish-edit check stops before any data is read.
         If Not SM_FinishEdit() Then Exit Sub
         Dim instance As New SingleMachineData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If
@@ -39,8 +37,7 @@ Partial Public Class Form1
                     Next
                 End If
             Next
-            Dim numDist As New Integer
-            numDist = idL.Count
+            Dim numDist As Integer = idL.Count
             ' The upper bound numDist gives one spare row beyond the collected rows. For example,
             ' 3 empirical rows give a 4 x 3 array.
             Dim dist(numDist, 2) As Double
@@ -98,9 +95,7 @@ Partial Public Class Form1
 
         If Not PM_FinishEdit() Then Exit Sub
         Dim instance As New ParallelMachineData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If
@@ -183,9 +178,7 @@ Partial Public Class Form1
         If Not PM_FinishEdit() Then Exit Sub
 
         Dim instance As New ParallelMachineData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If
@@ -211,8 +204,7 @@ Partial Public Class Form1
                     Next
                 End If
             Next
-            Dim numDist As New Integer
-            numDist = idL.Count
+            Dim numDist As Integer = idL.Count
             ' The upper bound numDist leaves one spare row after the collected rows, as in the
             ' single machine case.
             Dim dist(numDist, 2) As Double
@@ -257,9 +249,7 @@ Partial Public Class Form1
         If Not FS_FinishEdit() Then Exit Sub
         FS_PopulateAll()
         Dim instance As New FlowShopData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If
@@ -389,9 +379,7 @@ Partial Public Class Form1
         If Not FS_FinishEdit() Then Exit Sub
         FS_PopulateAll()
         Dim instance As New FlowShopData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If
@@ -420,8 +408,7 @@ Partial Public Class Form1
                     End If
                 Next
             Next
-            Dim numDist As New Integer
-            numDist = idL.Count
+            Dim numDist As Integer = idL.Count
             ' One spare row beyond the collected empirical rows.
             Dim dist(numDist, 2) As Double
             For i As Integer = 0 To numDist - 1
@@ -454,9 +441,7 @@ Partial Public Class Form1
         If Not JS_FinishEdit() Then Exit Sub
         JS_Populate()
         Dim instance As New JobShopData
-        Dim validInput As Boolean
-        validInput = instance.readData(Me)
-        If validInput = False Then
+        If instance.readData(Me) = False Then
             MsgBox("Input data is incomplete.")
             Exit Sub
         End If

@@ -32,7 +32,6 @@ Public Class ParallelMachineData
         ReDim distribution(0 To n - 1)
         ReDim arg1(0 To n - 1), arg2(0 To n - 1), id(0 To n - 1)
 
-        Dim mu2, sigma4, sigma6 As New List(Of Double)
         ReDim seq(0 To m - 1, 0 To n - 1)
         Dim jobname As New Hashtable
 
