@@ -98,18 +98,18 @@ Public Class FlowShopData
 
     Public Sub outputNormalResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Normal Approximation]" & vbNewLine
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Normal Approximation]" & vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
     Public Sub outputMixtureResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double, ByVal g As Integer)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Mixture Analysis]     " & Chr(9) _
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Mixture Analysis]     " & vbTab _
             & "with [" & Str(g) & " ]-component mixtures" + vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
     Public Sub outputSimulationResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double, ByVal nRun As Integer)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Monte Carlo Simulation]" & Chr(9) _
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Monte Carlo Simulation]" & vbTab _
             & "with [" & Str(nRun) & " ] repetitions" + vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
@@ -117,10 +117,10 @@ Public Class FlowShopData
     Public Sub outputProblem(ByRef form As Form1)
 
         ' Text is appended, so earlier results stay in OutputBox.
-        form.OutputBox.Text += "Machine configuration:" & Chr(9) & "[Flow Shop]" & vbNewLine
-        form.OutputBox.Text += "Number of jobs:       " & Chr(9) & "[" & Str(n) & " ]" & vbNewLine
-        form.OutputBox.Text += "Number of machines:   " & Chr(9) & "[" & Str(m) & " ]" & vbNewLine
-        form.OutputBox.Text += "Job routing:          " & Chr(9) & "[ " & routing & " ]" & vbNewLine
-        form.OutputBox.Text += "Processing sequence:  " & Chr(9) & "[ " & seqStr & " ]" & vbNewLine
+        form.OutputBox.Text += "Machine configuration:" & vbTab & "[Flow Shop]" & vbNewLine
+        form.OutputBox.Text += "Number of jobs:       " & vbTab & "[" & Str(n) & " ]" & vbNewLine
+        form.OutputBox.Text += "Number of machines:   " & vbTab & "[" & Str(m) & " ]" & vbNewLine
+        form.OutputBox.Text += "Job routing:          " & vbTab & "[ " & routing & " ]" & vbNewLine
+        form.OutputBox.Text += "Processing sequence:  " & vbTab & "[ " & seqStr & " ]" & vbNewLine
     End Sub
 End Class

@@ -432,7 +432,7 @@ Partial Public Class Form1
             lambda(0 To (data.n - 1), 0 To (nComponents - 1)) As Double
             Dim pp(0 To (nComponents - 1)) As Double, mmu(0 To (nComponents - 1)) As Double, llambda(0 To (nComponents - 1)) As Double
             For i As Integer = 0 To data.n - 1
-                If data.distribution(i) = distributionid.empirical Then
+                If data.distribution(i) = distributionid.Empirical Then
                     ' The empirical points for job i are its rows in EmpiricalDistributionTable
                     ' with a matching ID, ordered by Value ascending. ea and pa are filled in that
                     ' order.

@@ -24,10 +24,10 @@ Partial Public Class Form1
             Dim valueL As New List(Of Double)
             Dim probL As New List(Of Double)
             For i As Integer = 0 To instance.n - 1
-                ' Code 9 is the only distribution read from EmpiricalDistributionTable. The rows
+                ' Empirical is the only distribution read from EmpiricalDistributionTable. The rows
                 ' of all such jobs are appended in job order, and each row keeps its ID in column
                 ' 0 of dist.
-                If instance.distribution(i) = 9 Then
+                If instance.distribution(i) = distributionid.Empirical Then
                     ' Sorting by Value keeps each job's support points in ascending order.
                     Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(i).ToString, "Value ASC")
                     For Each row As DataRow In rows
@@ -47,7 +47,7 @@ Partial Public Class Form1
                 dist(i, 2) = probL(i)
             Next
             ' The spare row is zeroed so that dist(0, 0) exists and can be passed even when no job
-            ' uses code 9 and numDist is 0.
+            ' is empirical and numDist is 0.
             dist(numDist, 0) = 0.0
             dist(numDist, 1) = 0.0
             dist(numDist, 2) = 0.0
@@ -124,9 +124,9 @@ Partial Public Class Form1
                 Dim v2(ncomp - 1) As Double
                 Dim p2(ncomp - 1) As Double
                 For i As Integer = 0 To instance.n - 1
-                    ' For code 9 the mixture is built from the table rows, sorted by Value. Other
+                    ' For Empirical the mixture is built from the table rows, sorted by Value. Other
                     ' codes use arg1 and arg2.
-                    If instance.distribution(i) = 9 Then
+                    If instance.distribution(i) = distributionid.Empirical Then
                         Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(i).ToString, "Value ASC")
                         ' An empirical ID with no rows gives zero-length arrays, and value(0) then
                         ' throws. The Catch below only logs that.
@@ -194,8 +194,8 @@ Partial Public Class Form1
             Dim valueL As New List(Of Double)
             Dim probL As New List(Of Double)
             For i As Integer = 0 To instance.n - 1
-                ' Rows of every code-9 job are appended in job order, each tagged with its ID.
-                If instance.distribution(i) = 9 Then
+                ' Rows of every empirical job are appended in job order, each tagged with its ID.
+                If instance.distribution(i) = distributionid.Empirical Then
                     Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(i).ToString, "Value ASC")
                     For Each row As DataRow In rows
                         idL.Add(row("ID"))
@@ -281,9 +281,9 @@ Partial Public Class Form1
                     Dim p2(ncomp - 1) As Double
                     For j As Integer = 0 To instance.m - 1
                         For i As Integer = 0 To instance.n - 1
-                            ' For code 9 the mixture comes from that operation's table rows. Other
+                            ' For Empirical the mixture comes from that operation's table rows. Other
                             ' codes use arg1 and arg2.
-                            If instance.dist(j, i) = 9 Then
+                            If instance.dist(j, i) = distributionid.Empirical Then
                                 Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(j, i).ToString, "Value ASC")
                                 Dim value(rows.Length - 1) As Double
                                 Dim prob(rows.Length - 1) As Double
@@ -396,9 +396,9 @@ Partial Public Class Form1
             Dim probL As New List(Of Double)
             For j As Integer = 0 To instance.m - 1
                 For i As Integer = 0 To instance.n - 1
-                    ' Rows of every code-9 operation are appended machine by machine, each tagged
+                    ' Rows of every empirical operation are appended machine by machine, each tagged
                     ' with its ID.
-                    If instance.dist(j, i) = 9 Then
+                    If instance.dist(j, i) = distributionid.Empirical Then
                         Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(j, i).ToString, "Value ASC")
                         For Each row As DataRow In rows
                             idL.Add(row("ID"))
@@ -416,7 +416,7 @@ Partial Public Class Form1
                 dist(i, 1) = valueL(i)
                 dist(i, 2) = probL(i)
             Next
-            ' The zeroed spare row keeps dist(0, 0) valid when no operation uses code 9.
+            ' The zeroed spare row keeps dist(0, 0) valid when no operation is empirical.
             dist(numDist, 0) = 0.0
             dist(numDist, 1) = 0.0
             dist(numDist, 2) = 0.0
@@ -473,7 +473,7 @@ Partial Public Class Form1
                     Dim p2(ncomp - 1) As Double
                     For j As Integer = 0 To instance.m - 1
                         For i As Integer = 0 To instance.n - 1
-                            If instance.dist(j, i) = 9 Then
+                            If instance.dist(j, i) = distributionid.Empirical Then
                                 Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(j, i).ToString, "Value ASC")
                                 Dim value(rows.Length - 1) As Double
                                 Dim prob(rows.Length - 1) As Double
@@ -544,7 +544,7 @@ Partial Public Class Form1
             Dim probL As New List(Of Double)
             For j As Integer = 0 To instance.m - 1
                 For i As Integer = 0 To instance.n - 1
-                    If instance.dist(j, i) = 9 Then
+                    If instance.dist(j, i) = distributionid.Empirical Then
                         Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(j, i).ToString, "Value ASC")
                         For Each row As DataRow In rows
                             idL.Add(row("ID"))
@@ -555,7 +555,7 @@ Partial Public Class Form1
                 Next
             Next
             Dim numDist As Integer = idL.Count
-            ' One spare, zeroed row keeps dist(0, 0) valid when no operation uses code 9.
+            ' One spare, zeroed row keeps dist(0, 0) valid when no operation is empirical.
             Dim dist(numDist, 2) As Double
             For i As Integer = 0 To numDist - 1
                 dist(i, 0) = idL(i)

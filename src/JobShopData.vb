@@ -57,7 +57,7 @@ Public Class JobShopData
 
         ' Routings: the cells after JobIndex and Job, empty cells skipped.
         For i = 0 To n - 1
-            routings += "                      " & Chr(9) & "[ " & jobs(i)("Job") & ": "
+            routings += "                      " & vbTab & "[ " & jobs(i)("Job") & ": "
             s = 0
             For c As Integer = 2 To form.DataSet1.JobShopRoutings.Columns.Count - 1
                 If IsDBNull(jobs(i)(c)) OrElse jobs(i)(c) = "" Then Continue For
@@ -72,7 +72,7 @@ Public Class JobShopData
 
         ' Sequences: the cells after Machine, empty cells skipped.
         For j = 0 To m - 1
-            sequences += "                      " & Chr(9) & "[ " & machines(j)("Machine") & ": "
+            sequences += "                      " & vbTab & "[ " & machines(j)("Machine") & ": "
             s = 0
             For c As Integer = 1 To form.DataSet1.JobShopSequences.Columns.Count - 1
                 If IsDBNull(machines(j)(c)) OrElse machines(j)(c) = "" Then Continue For
@@ -109,26 +109,26 @@ Public Class JobShopData
 
     Public Sub outputNormalResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Normal Approximation]" & vbNewLine
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Normal Approximation]" & vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
     Public Sub outputMixtureResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double, ByVal g As Integer)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Mixture Analysis]     " & Chr(9) _
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Mixture Analysis]     " & vbTab _
             & "with [" & Str(g) & " ]-component mixtures" + vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
     Public Sub outputSimulationResults(ByRef form As Form1, ByVal x As Double, ByVal y As Double, ByVal nRun As Integer)
         outputProblem(form)
-        form.OutputBox.Text += "Approach used:        " & Chr(9) & "[Monte Carlo Simulation]" & Chr(9) _
+        form.OutputBox.Text += "Approach used:        " & vbTab & "[Monte Carlo Simulation]" & vbTab _
             & "with [" & Str(nRun) & " ] repetitions" + vbNewLine
         SingleMachineData.outputXY(form, x, y, "Makespan")
     End Sub
 
     Public Sub outputProblem(ByRef form As Form1)
-        form.OutputBox.Text += "Machine configuration:" & Chr(9) & "[Job Shop]" & vbNewLine
-        form.OutputBox.Text += "Number of jobs:       " & Chr(9) & "[" & Str(n) & " ]" & vbNewLine
-        form.OutputBox.Text += "Number of machines:   " & Chr(9) & "[" & Str(m) & " ]" & vbNewLine
+        form.OutputBox.Text += "Machine configuration:" & vbTab & "[Job Shop]" & vbNewLine
+        form.OutputBox.Text += "Number of jobs:       " & vbTab & "[" & Str(n) & " ]" & vbNewLine
+        form.OutputBox.Text += "Number of machines:   " & vbTab & "[" & Str(m) & " ]" & vbNewLine
         form.OutputBox.Text += "Job routings:         " & vbNewLine & routings
         form.OutputBox.Text += "Machine sequences:    " & vbNewLine & sequences
     End Sub
