@@ -20,12 +20,12 @@ Partial Class EmpiricalDistributionDialog
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.LoadHistogramButton = New System.Windows.Forms.Button
+        Me.LoadCDFButton = New System.Windows.Forms.Button
+        Me.OK_Button = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
-        Me.Button4 = New System.Windows.Forms.Button
+        Me.Cancel_Button = New System.Windows.Forms.Button
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -37,32 +37,32 @@ Partial Class EmpiricalDistributionDialog
         Me.DataGridView1.Size = New System.Drawing.Size(262, 260)
         Me.DataGridView1.TabIndex = 0
         '
-        'Button1
+        'LoadHistogramButton
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 291)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(62, 36)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Load Histogram"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.LoadHistogramButton.Location = New System.Drawing.Point(12, 291)
+        Me.LoadHistogramButton.Name = "LoadHistogramButton"
+        Me.LoadHistogramButton.Size = New System.Drawing.Size(62, 36)
+        Me.LoadHistogramButton.TabIndex = 1
+        Me.LoadHistogramButton.Text = "Load Histogram"
+        Me.LoadHistogramButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'LoadCDFButton
         '
-        Me.Button2.Location = New System.Drawing.Point(80, 291)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(61, 36)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "Load CDF"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.LoadCDFButton.Location = New System.Drawing.Point(80, 291)
+        Me.LoadCDFButton.Name = "LoadCDFButton"
+        Me.LoadCDFButton.Size = New System.Drawing.Size(61, 36)
+        Me.LoadCDFButton.TabIndex = 1
+        Me.LoadCDFButton.Text = "Load CDF"
+        Me.LoadCDFButton.UseVisualStyleBackColor = True
         '
-        'Button3
+        'OK_Button
         '
-        Me.Button3.Location = New System.Drawing.Point(146, 291)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(61, 36)
-        Me.Button3.TabIndex = 1
-        Me.Button3.Text = "OK"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.OK_Button.Location = New System.Drawing.Point(146, 291)
+        Me.OK_Button.Name = "OK_Button"
+        Me.OK_Button.Size = New System.Drawing.Size(61, 36)
+        Me.OK_Button.TabIndex = 1
+        Me.OK_Button.Text = "OK"
+        Me.OK_Button.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -78,14 +78,14 @@ Partial Class EmpiricalDistributionDialog
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         Me.OpenFileDialog1.Filter = "Text file(Comma-Separated Values *.csv)|*.csv"
         '
-        'Button4
+        'Cancel_Button
         '
-        Me.Button4.Location = New System.Drawing.Point(213, 291)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(61, 36)
-        Me.Button4.TabIndex = 1
-        Me.Button4.Text = "Cancel"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.Cancel_Button.Location = New System.Drawing.Point(213, 291)
+        Me.Cancel_Button.Name = "Cancel_Button"
+        Me.Cancel_Button.Size = New System.Drawing.Size(61, 36)
+        Me.Cancel_Button.TabIndex = 1
+        Me.Cancel_Button.Text = "Cancel"
+        Me.Cancel_Button.UseVisualStyleBackColor = True
         '
         'EmpiricalDistributionDialog
         '
@@ -93,10 +93,10 @@ Partial Class EmpiricalDistributionDialog
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(286, 339)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Cancel_Button)
+        Me.Controls.Add(Me.OK_Button)
+        Me.Controls.Add(Me.LoadCDFButton)
+        Me.Controls.Add(Me.LoadHistogramButton)
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "EmpiricalDistributionDialog"
         Me.Text = "Empirical Distribution Dialog"
@@ -106,10 +106,10 @@ Partial Class EmpiricalDistributionDialog
 
     End Sub
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents LoadHistogramButton As System.Windows.Forms.Button
+    Friend WithEvents LoadCDFButton As System.Windows.Forms.Button
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
 End Class

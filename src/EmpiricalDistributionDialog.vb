@@ -13,7 +13,7 @@ Public Class EmpiricalDistributionDialog
         Me.DataGridView1.DataSource = New BindingSource(Me.ds1, "TempDistributionTable")
         If Type.GetType("Mono.Runtime") IsNot Nothing Then MonoNewRow.Drive(DataGridView1, AddressOf DataGridView1_DataError)
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub LoadHistogramButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadHistogramButton.Click
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim fName As String
             fName = OpenFileDialog1.FileName
@@ -58,7 +58,7 @@ Public Class EmpiricalDistributionDialog
         End If
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub LoadCDFButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadCDFButton.Click
         Dim frequency As Double
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim fName As String
@@ -86,12 +86,12 @@ Public Class EmpiricalDistributionDialog
             End If
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
 
     End Sub
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
 

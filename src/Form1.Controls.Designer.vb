@@ -35,7 +35,7 @@ Partial Class Form1
     Friend WithEvents FS_PopulateButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FS_ReorderMachineButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FS_ReorderJobButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FSnormButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplitContainer5 As System.Windows.Forms.SplitContainer
     Friend WithEvents SplitContainer6 As System.Windows.Forms.SplitContainer
     Friend WithEvents PM_JobsView As System.Windows.Forms.DataGridView
@@ -64,7 +64,7 @@ Partial Class Form1
     Friend WithEvents ToolStrip8 As System.Windows.Forms.ToolStrip
     Friend WithEvents JS_PopulateButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents JS_ReorderButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents JSnormButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip9 As System.Windows.Forms.ToolStrip
     Friend WithEvents JS_UpdateButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip10 As System.Windows.Forms.ToolStrip
@@ -128,8 +128,8 @@ Partial Class Form1
     Friend WithEvents PM_UpdateButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FSmixButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FSsimButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents JSmixButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents JSsimButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PM_PositionComboBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -154,7 +154,7 @@ Partial Class Form1
     Friend WithEvents PM_ReorderButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PM_MeasureSelector As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PMnormButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PMmixButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PMsimButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel

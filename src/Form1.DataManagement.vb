@@ -106,7 +106,7 @@ Partial Public Class Form1
         PM_NumOfMach.TextBox.MinimumSize = New Size(50, 0)
         ' The "*" row of the grids that a user types rows into is driven by MonoNewRow.
         For Each g As DataGridView In New DataGridView() {SingleMachineDataView, PM_JobsView, PM_SequencesView, FlowShopMachineView, FlowShopJobView, JS_JobSequencesView, JS_JobRoutingsView}
-            MonoNewRow.Drive(g, AddressOf DataGridView1_DataError)
+            MonoNewRow.Drive(g, AddressOf DataGridView_DataError)
         Next
         ' Mono's grid shows the columns added to its table, and drops those removed, only once it is
         ' bound anew (the other columns keep what the program gave them), and paints the headers given
@@ -448,7 +448,7 @@ Partial Public Class Form1
 
 #Region "Help Functions"
 
-    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles FlowShopMeanView.DataError, FlowShopJobView.DataError, FlowShopMachineView.DataError, FlowShopSeqenceView.DataError, FlowShopVarianceView.DataError, PM_JobsView.DataError, PM_SequencesView.DataError, ParallelMachineSequenceView.DataError, JobShopMeanView.DataError, JobShopVarianceView.DataError, JS_JobSequencesView.DataError, JS_JobRoutingsView.DataError, JS_SequenceView.DataError, SingleMachineDataView.DataError, FlowShopDistributionView.DataError, JobShopDistributionView.DataError, SingleMachineSequenceView.DataError
+    Private Sub DataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles FlowShopMeanView.DataError, FlowShopJobView.DataError, FlowShopMachineView.DataError, FlowShopSeqenceView.DataError, FlowShopVarianceView.DataError, PM_JobsView.DataError, PM_SequencesView.DataError, ParallelMachineSequenceView.DataError, JobShopMeanView.DataError, JobShopVarianceView.DataError, JS_JobSequencesView.DataError, JS_JobRoutingsView.DataError, JS_SequenceView.DataError, SingleMachineDataView.DataError, FlowShopDistributionView.DataError, JobShopDistributionView.DataError, SingleMachineSequenceView.DataError
 
         MessageBox.Show("Error happened " & e.Context.ToString)
 

@@ -53,7 +53,7 @@ Partial Class Form1
         Me.PM_ReorderButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.PM_MeasureSelector = New System.Windows.Forms.ToolStripComboBox
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
+        Me.PMnormButton = New System.Windows.Forms.ToolStripButton
         Me.PMmixButton = New System.Windows.Forms.ToolStripButton
         Me.PMsimButton = New System.Windows.Forms.ToolStripButton
         Me.SplitContainer6 = New System.Windows.Forms.SplitContainer
@@ -97,7 +97,7 @@ Partial Class Form1
         Me.FS_PopulateButton = New System.Windows.Forms.ToolStripButton
         Me.FS_ReorderJobButton = New System.Windows.Forms.ToolStripButton
         Me.FS_ReorderMachineButton = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton
+        Me.FSnormButton = New System.Windows.Forms.ToolStripButton
         Me.FSmixButton = New System.Windows.Forms.ToolStripButton
         Me.FSsimButton = New System.Windows.Forms.ToolStripButton
         Me.SplitContainer9 = New System.Windows.Forms.SplitContainer
@@ -139,9 +139,9 @@ Partial Class Form1
         Me.ToolStrip8 = New System.Windows.Forms.ToolStrip
         Me.JS_PopulateButton = New System.Windows.Forms.ToolStripButton
         Me.JS_ReorderButton = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton
+        Me.JSnormButton = New System.Windows.Forms.ToolStripButton
+        Me.JSmixButton = New System.Windows.Forms.ToolStripButton
+        Me.JSsimButton = New System.Windows.Forms.ToolStripButton
         Me.TabControl4 = New System.Windows.Forms.TabControl
         Me.JS_SequencesTabPage = New System.Windows.Forms.TabPage
         Me.JS_JobSequencesView = New System.Windows.Forms.DataGridView
@@ -571,7 +571,7 @@ Partial Class Form1
         Me.TableLayoutPanel3.TabIndex = 3
         'ToolStrip6
         Me.ToolStrip6.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolStrip6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.PM_NumOfMach, Me.SetupPM, Me.PM_ReorderButton, Me.ToolStripSeparator3, Me.PM_MeasureSelector, Me.ToolStripButton3, Me.PMmixButton, Me.PMsimButton})
+        Me.ToolStrip6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.PM_NumOfMach, Me.SetupPM, Me.PM_ReorderButton, Me.ToolStripSeparator3, Me.PM_MeasureSelector, Me.PMnormButton, Me.PMmixButton, Me.PMsimButton})
         Me.ToolStrip6.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip6.Name = "ToolStrip6"
         Me.ToolStrip6.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -608,12 +608,12 @@ Partial Class Form1
         Me.PM_MeasureSelector.Name = "PM_MeasureSelector"
         Me.PM_MeasureSelector.Size = New System.Drawing.Size(130, 30)
         Me.PM_MeasureSelector.Text = "Makespan"
-        'ToolStripButton3
-        Me.ToolStripButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton3.Image = My.Resources.Resources.Launch
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(23, 27)
-        Me.ToolStripButton3.Text = "Normal Approximation"
+        'PMnormButton
+        Me.PMnormButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PMnormButton.Image = My.Resources.Resources.Launch
+        Me.PMnormButton.Name = "PMnormButton"
+        Me.PMnormButton.Size = New System.Drawing.Size(23, 27)
+        Me.PMnormButton.Text = "Normal Approximation"
         'PMmixButton
         Me.PMmixButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.PMmixButton.Image = My.Resources.Resources.Mixture
@@ -954,7 +954,7 @@ Partial Class Form1
         Me.TableLayoutPanel7.TabIndex = 6
         'ToolStrip4
         Me.ToolStrip4.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FS_PopulateButton, Me.FS_ReorderJobButton, Me.FS_ReorderMachineButton, Me.ToolStripButton9, Me.FSmixButton, Me.FSsimButton})
+        Me.ToolStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FS_PopulateButton, Me.FS_ReorderJobButton, Me.FS_ReorderMachineButton, Me.FSnormButton, Me.FSmixButton, Me.FSsimButton})
         Me.ToolStrip4.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip4.Name = "ToolStrip4"
         Me.ToolStrip4.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -986,12 +986,12 @@ Partial Class Form1
         Me.FS_ReorderMachineButton.Size = New System.Drawing.Size(92, 27)
         Me.FS_ReorderMachineButton.Text = "Machines>>>"
         Me.FS_ReorderMachineButton.ToolTipText = "Adjust Routing"
-        'ToolStripButton9
-        Me.ToolStripButton9.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton9.Image = My.Resources.Resources.Launch
-        Me.ToolStripButton9.Name = "ToolStripButton9"
-        Me.ToolStripButton9.Size = New System.Drawing.Size(23, 27)
-        Me.ToolStripButton9.Text = "Normal Approximation"
+        'FSnormButton
+        Me.FSnormButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.FSnormButton.Image = My.Resources.Resources.Launch
+        Me.FSnormButton.Name = "FSnormButton"
+        Me.FSnormButton.Size = New System.Drawing.Size(23, 27)
+        Me.FSnormButton.Text = "Normal Approximation"
         'FSmixButton
         Me.FSmixButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.FSmixButton.Image = My.Resources.Resources.Mixture
@@ -1324,7 +1324,7 @@ Partial Class Form1
         Me.TableLayoutPanel11.TabIndex = 2
         'ToolStrip8
         Me.ToolStrip8.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolStrip8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JS_PopulateButton, Me.JS_ReorderButton, Me.ToolStripButton7, Me.ToolStripButton1, Me.ToolStripButton4})
+        Me.ToolStrip8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JS_PopulateButton, Me.JS_ReorderButton, Me.JSnormButton, Me.JSmixButton, Me.JSsimButton})
         Me.ToolStrip8.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip8.Name = "ToolStrip8"
         Me.ToolStrip8.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -1347,24 +1347,24 @@ Partial Class Form1
         Me.JS_ReorderButton.Size = New System.Drawing.Size(39, 27)
         Me.JS_ReorderButton.Text = ">>>"
         Me.JS_ReorderButton.ToolTipText = "Adjust Job Order"
-        'ToolStripButton7
-        Me.ToolStripButton7.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton7.Image = My.Resources.Resources.Launch
-        Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Size = New System.Drawing.Size(23, 27)
-        Me.ToolStripButton7.Text = "Normal Approximation"
-        'ToolStripButton1
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = My.Resources.Resources.Mixture
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 27)
-        Me.ToolStripButton1.Text = "Mixture Approximation"
-        'ToolStripButton4
-        Me.ToolStripButton4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton4.Image = My.Resources.Resources.Simulation
-        Me.ToolStripButton4.Name = "ToolStripButton4"
-        Me.ToolStripButton4.Size = New System.Drawing.Size(23, 27)
-        Me.ToolStripButton4.Text = "Simulation"
+        'JSnormButton
+        Me.JSnormButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.JSnormButton.Image = My.Resources.Resources.Launch
+        Me.JSnormButton.Name = "JSnormButton"
+        Me.JSnormButton.Size = New System.Drawing.Size(23, 27)
+        Me.JSnormButton.Text = "Normal Approximation"
+        'JSmixButton
+        Me.JSmixButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.JSmixButton.Image = My.Resources.Resources.Mixture
+        Me.JSmixButton.Name = "JSmixButton"
+        Me.JSmixButton.Size = New System.Drawing.Size(23, 27)
+        Me.JSmixButton.Text = "Mixture Approximation"
+        'JSsimButton
+        Me.JSsimButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.JSsimButton.Image = My.Resources.Resources.Simulation
+        Me.JSsimButton.Name = "JSsimButton"
+        Me.JSsimButton.Size = New System.Drawing.Size(23, 27)
+        Me.JSsimButton.Text = "Simulation"
         'TabControl4
         Me.TabControl4.Controls.Add(Me.JS_SequencesTabPage)
         Me.TabControl4.Controls.Add(Me.JS_RoutingsTabPage)

@@ -107,7 +107,7 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMnormButton.Click
+    Private Sub SMnormButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMnormButton.Click
         If SM_FinishEdit() = False Then Exit Sub
 
         ' Create data object
@@ -217,7 +217,7 @@ Partial Public Class Form1
         inputDistribution(sender, e, 2, 3)
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub PMnormButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PMnormButton.Click
         If PM_FinishEdit() = False Then Exit Sub
 
         ' Create data object
@@ -249,7 +249,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+    Private Sub FSnormButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FSnormButton.Click
         If FS_FinishEdit() = False Then Exit Sub
 
         ' FS_PopulateAll runs before readData so that readData sees the flow shop tables after
@@ -362,7 +362,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
+    Private Sub JSnormButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JSnormButton.Click
         If JS_FinishEdit() = False Then Exit Sub
 
         Call JS_Populate()
@@ -427,10 +427,10 @@ Partial Public Class Form1
             bf.Show()
             bf.Refresh()
 
-            ' convert single machine distributions to mixtures of exponentials
-            Dim p(0 To (data.n - 1), 0 To (nComponents - 1)) As Double, mu(0 To (data.n - 1), 0 To (nComponents - 1)) As Double, _
-            lambda(0 To (data.n - 1), 0 To (nComponents - 1)) As Double
-            Dim pp(0 To (nComponents - 1)) As Double, mmu(0 To (nComponents - 1)) As Double, llambda(0 To (nComponents - 1)) As Double
+            ' convert single machine distributions to normal mixtures
+            Dim mu(0 To (data.n - 1), 0 To (nComponents - 1)) As Double, sigma2(0 To (data.n - 1), 0 To (nComponents - 1)) As Double, _
+            p(0 To (data.n - 1), 0 To (nComponents - 1)) As Double
+            Dim mmu(0 To (nComponents - 1)) As Double, ssigma2(0 To (nComponents - 1)) As Double, pp(0 To (nComponents - 1)) As Double
             For i As Integer = 0 To data.n - 1
                 If data.distribution(i) = distributionid.Empirical Then
                     ' The empirical points for job i are its rows in EmpiricalDistributionTable
@@ -442,16 +442,16 @@ Partial Public Class Form1
                         ea(jj) = empiricalstuff(jj)("Value")
                         pa(jj) = empiricalstuff(jj)("Probability")
                     Next
-                    Call call_getMixtureEmpirical(pp(0), mmu(0), llambda(0), nComponents, _
+                    Call call_getMixtureEmpirical(mmu(0), ssigma2(0), pp(0), nComponents, _
                         empiricalstuff.Length, ea(0), pa(0))
                 Else
-                    Call call_getMixture2(pp(0), mmu(0), llambda(0), data.distribution(i), _
+                    Call call_getMixture2(mmu(0), ssigma2(0), pp(0), data.distribution(i), _
                         data.arg1(i), data.arg2(i), nComponents)
                 End If
                 For j As Integer = 0 To nComponents - 1
-                    p(i, j) = pp(j)
                     mu(i, j) = mmu(j)
-                    lambda(i, j) = llambda(j)
+                    sigma2(i, j) = ssigma2(j)
+                    p(i, j) = pp(j)
                 Next
             Next
 
@@ -468,23 +468,23 @@ Partial Public Class Form1
                 Case "TT"
                     Call call_mix_totaltardiness(expectation, variance, _
                         data.n, data.seq(0), data.due(0), _
-                        p(0, 0), mu(0, 0), lambda(0, 0), nComponents)
+                        mu(0, 0), sigma2(0, 0), p(0, 0), nComponents)
                 Case "TWT"
                     Call call_mix_totalweightedtardiness(expectation, variance, _
                         data.n, data.seq(0), data.weight(0), data.due(0), _
-                        p(0, 0), mu(0, 0), lambda(0, 0), nComponents)
+                        mu(0, 0), sigma2(0, 0), p(0, 0), nComponents)
                 Case "TNTJ"
                     Call call_mix_totaltardyjobs(expectation, variance, _
                         data.n, data.seq(0), data.due(0), _
-                        p(0, 0), mu(0, 0), lambda(0, 0), nComponents)
+                        mu(0, 0), sigma2(0, 0), p(0, 0), nComponents)
                 Case "TWNTJ"
                     Call call_mix_totalweightedtardyjobs(expectation, variance, _
                         data.n, data.seq(0), data.weight(0), data.due(0), _
-                        p(0, 0), mu(0, 0), lambda(0, 0), nComponents)
+                        mu(0, 0), sigma2(0, 0), p(0, 0), nComponents)
                 Case "MaxL"
                     Call call_mix_maxl(expectation, variance, _
                         data.n, data.seq(0), data.due(0), _
-                        p(0, 0), mu(0, 0), lambda(0, 0), nComponents)
+                        mu(0, 0), sigma2(0, 0), p(0, 0), nComponents)
             End Select
 
             Call MarkNumber()

@@ -117,9 +117,9 @@ Partial Public Class Form1
 
                 ' ncomp must be at least 1, since element (0) or (0, 0) of these arrays is passed
                 ' to the wrappers.
-                Dim p(instance.n - 1, ncomp - 1) As Double
-                Dim v(instance.n - 1, ncomp - 1) As Double
                 Dim m(instance.n - 1, ncomp - 1) As Double
+                Dim v(instance.n - 1, ncomp - 1) As Double
+                Dim p(instance.n - 1, ncomp - 1) As Double
                 Dim m2(ncomp - 1) As Double
                 Dim v2(ncomp - 1) As Double
                 Dim p2(ncomp - 1) As Double
@@ -129,7 +129,7 @@ Partial Public Class Form1
                     If instance.distribution(i) = distributionid.Empirical Then
                         Dim rows() As DataRow = Me.DataSet1.EmpiricalDistributionTable.Select("ID=" & instance.id(i).ToString, "Value ASC")
                         ' An empirical ID with no rows gives zero-length arrays, and value(0) then
-                        ' throws. The Catch below only logs that.
+                        ' throws. The Catch below logs and shows that.
                         Dim value(rows.Length - 1) As Double
                         Dim prob(rows.Length - 1) As Double
                         For j As Integer = 0 To rows.Length - 1
@@ -143,12 +143,11 @@ Partial Public Class Form1
 
                     End If
                     ' m2, v2 and p2 are shared by all jobs and overwritten by each getMixture
-                    ' call, so they are copied into row i before the next job. p takes m2 and m
-                    ' takes p2, in that order.
+                    ' call, so they are copied into row i before the next job.
                     For j As Integer = 0 To ncomp - 1
-                        p(i, j) = m2(j)
+                        m(i, j) = m2(j)
                         v(i, j) = v2(j)
-                        m(i, j) = p2(j)
+                        p(i, j) = p2(j)
                     Next
                 Next
 
@@ -157,7 +156,7 @@ Partial Public Class Form1
                 busyForm.Label1.Text = "Status: Calculating expectation and variance using mixture models."
                 busyForm.Refresh()
                 busyForm.Refresh()
-                call_mix_pm_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.seq(0, 0), p(0, 0), v(0, 0), m(0, 0), ncomp)
+                call_mix_pm_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.seq(0, 0), m(0, 0), v(0, 0), p(0, 0), ncomp)
                 MarkNumber()
                 instance.outputMixtureResults(Me, expectation, variance, ncomp)
             Catch ex As Exception
@@ -273,9 +272,9 @@ Partial Public Class Form1
                     busyForm.Show()
                     busyForm.Refresh()
 
-                    Dim p(instance.m * instance.n - 1, ncomp - 1) As Double
-                    Dim v(instance.m * instance.n - 1, ncomp - 1) As Double
                     Dim m(instance.m * instance.n - 1, ncomp - 1) As Double
+                    Dim v(instance.m * instance.n - 1, ncomp - 1) As Double
+                    Dim p(instance.m * instance.n - 1, ncomp - 1) As Double
                     Dim m2(ncomp - 1) As Double
                     Dim v2(ncomp - 1) As Double
                     Dim p2(ncomp - 1) As Double
@@ -302,9 +301,9 @@ Partial Public Class Form1
                                 ' The flat row index j * n + i stores each machine's operations as
                                 ' a block of n rows. With n = 4, machine 1 and job 2 land in row
                                 ' 6.
-                                p(j * instance.n + i, k) = m2(k)
+                                m(j * instance.n + i, k) = m2(k)
                                 v(j * instance.n + i, k) = v2(k)
-                                m(j * instance.n + i, k) = p2(k)
+                                p(j * instance.n + i, k) = p2(k)
                             Next
                         Next
                     Next
@@ -314,7 +313,7 @@ Partial Public Class Form1
                     busyForm.Label1.Text = "Status: Calculating expectation and variance using mixture models."
                     busyForm.Refresh()
                     busyForm.Refresh()
-                    call_mix_fs_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.seq(0), p(0, 0), v(0, 0), m(0, 0), ncomp, nmax)
+                    call_mix_fs_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.seq(0), m(0, 0), v(0, 0), p(0, 0), ncomp, nmax)
                     MarkNumber()
                     instance.outputMixtureResults(Me, expectation, variance, ncomp)
                 Catch ex As Exception
@@ -437,7 +436,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "job shop"
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub JSmixButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JSmixButton.Click
         If Not JS_FinishEdit() Then Exit Sub
         JS_Populate()
         Dim instance As New JobShopData
@@ -465,9 +464,9 @@ Partial Public Class Form1
                     busyForm.Show()
                     busyForm.Refresh()
 
-                    Dim p(instance.m * instance.n - 1, ncomp - 1) As Double
-                    Dim v(instance.m * instance.n - 1, ncomp - 1) As Double
                     Dim m(instance.m * instance.n - 1, ncomp - 1) As Double
+                    Dim v(instance.m * instance.n - 1, ncomp - 1) As Double
+                    Dim p(instance.m * instance.n - 1, ncomp - 1) As Double
                     Dim m2(ncomp - 1) As Double
                     Dim v2(ncomp - 1) As Double
                     Dim p2(ncomp - 1) As Double
@@ -489,9 +488,9 @@ Partial Public Class Form1
                             For k As Integer = 0 To ncomp - 1
                                 ' This uses the same machine-major layout as the flow shop: row j
                                 ' * n + i, so with n = 4, machine 1 and job 2 use row 6.
-                                p(j * instance.n + i, k) = m2(k)
+                                m(j * instance.n + i, k) = m2(k)
                                 v(j * instance.n + i, k) = v2(k)
-                                m(j * instance.n + i, k) = p2(k)
+                                p(j * instance.n + i, k) = p2(k)
                             Next
                         Next
                     Next
@@ -501,7 +500,7 @@ Partial Public Class Form1
                     busyForm.Label1.Text = "Status: Calculating expectation and variance using mixture models."
                     busyForm.Refresh()
                     busyForm.Refresh()
-                    call_mix_js_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.jseq(0, 0), instance.mseq(0, 0), p(0, 0), v(0, 0), m(0, 0), ncomp, nmax)
+                    call_mix_js_makespan_wrapper2(expectation, variance, instance.n, instance.m, instance.jseq(0, 0), instance.mseq(0, 0), m(0, 0), v(0, 0), p(0, 0), ncomp, nmax)
                     ' Both results equal to -1 is taken as the deadlock signal. This path closes
                     ' busyForm itself, because Exit Sub skips the Close after the Try block.
                     If expectation = -1 And variance = -1 Then
@@ -523,7 +522,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub JSsimButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JSsimButton.Click
         If Not JS_FinishEdit() Then Exit Sub
         JS_Populate()
         Dim instance As New JobShopData

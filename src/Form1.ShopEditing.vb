@@ -146,7 +146,7 @@ Partial Public Class Form1
             Me.cleanColumns(1, colNames, DataSet1.PMSequences)
         End With
     End Sub
-    Private Sub ResetPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupPM.Click
+    Private Sub SetupPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupPM.Click
         ' Val reads the leading number, so "3x" gives 3 and text with no number gives 0, which
         ' changes nothing.
         Dim numOfMach As Integer = CInt(Val(PM_NumOfMach.Text))

@@ -17,12 +17,12 @@ Public Class ParallelMachineData
         ' Cleared below if any job has no distribution text.
         allDist = True
 
-        Dim datarowcontainer As DataRowCollection = form.DataSet1.ParallelMachine.Rows
-        Dim datarowcontainer3 As DataRowCollection = form.DataSet1.PMSequences.Rows
+        Dim jobRows As DataRowCollection = form.DataSet1.ParallelMachine.Rows
+        Dim sequenceRows As DataRowCollection = form.DataSet1.PMSequences.Rows
         measure = form.PM_MeasureSelector.Text
 
-        n = datarowcontainer.Count
-        m = datarowcontainer3.Count
+        n = jobRows.Count
+        m = sequenceRows.Count
         If m = 0 Or n = 0 Then
             Return False
         End If
@@ -37,14 +37,14 @@ Public Class ParallelMachineData
 
         For i As Integer = 0 To n - 1
             ' Maps each job name to its 1-based number. A duplicate name makes Add throw.
-            jobname.Add(datarowcontainer.Item(i).Item("Name"), i + 1)
-            If IsDBNull(datarowcontainer.Item(i).Item("Mean")) Or IsDBNull(datarowcontainer.Item(i).Item("Variance")) Then
+            jobname.Add(jobRows.Item(i).Item("Name"), i + 1)
+            If IsDBNull(jobRows.Item(i).Item("Mean")) Or IsDBNull(jobRows.Item(i).Item("Variance")) Then
                 Return False
             End If
-            mu(i) = datarowcontainer.Item(i).Item("Mean")
-            sigma2(i) = datarowcontainer.Item(i).Item("Variance")
-            If (Not IsDBNull(datarowcontainer.Item(i).Item("Distribution"))) AndAlso (Not datarowcontainer.Item(i).Item("Distribution") = "") Then
-                distribution(i) = TypeCode.getIdentifier(DistributionDialog.parseParameters(datarowcontainer.Item(i).Item("Distribution"), arg1(i), arg2(i), id(i)))
+            mu(i) = jobRows.Item(i).Item("Mean")
+            sigma2(i) = jobRows.Item(i).Item("Variance")
+            If (Not IsDBNull(jobRows.Item(i).Item("Distribution"))) AndAlso (Not jobRows.Item(i).Item("Distribution") = "") Then
+                distribution(i) = TypeCode.getIdentifier(DistributionDialog.parseParameters(jobRows.Item(i).Item("Distribution"), arg1(i), arg2(i), id(i)))
             Else
                 allDist = False
             End If
@@ -54,15 +54,15 @@ Public Class ParallelMachineData
             seq2str += "                      " & vbTab & "[ "
             For j As Integer = 0 To n - 1
                 ' Sequence cells start at column 1, one column per job position.
-                If (Not IsDBNull(datarowcontainer3.Item(i).Item(j + 1))) AndAlso (datarowcontainer3.Item(i).Item(j + 1).ToString.Length > 0) Then
+                If (Not IsDBNull(sequenceRows.Item(i).Item(j + 1))) AndAlso (sequenceRows.Item(i).Item(j + 1).ToString.Length > 0) Then
                     ' seq holds 1-based job numbers, with 0 marking an empty slot. A name that
                     ' matches no job also gives 0.
-                    seq(i, j) = jobname(datarowcontainer3.Item(i).Item(j + 1))
-                    seq2str += datarowcontainer3.Item(i).Item(j + 1)
+                    seq(i, j) = jobname(sequenceRows.Item(i).Item(j + 1))
+                    seq2str += sequenceRows.Item(i).Item(j + 1)
                     ' The arrow is added only when the next cell holds a job, so no arrow trails
                     ' the last job. The j < n - 1 test keeps the read of column j + 2 within the n
                     ' job columns.
-                    If (j < n - 1 AndAlso (Not IsDBNull(datarowcontainer3.Item(i).Item(j + 2))) AndAlso (datarowcontainer3.Item(i).Item(j + 2).ToString.Length > 0)) Then
+                    If (j < n - 1 AndAlso (Not IsDBNull(sequenceRows.Item(i).Item(j + 2))) AndAlso (sequenceRows.Item(i).Item(j + 2).ToString.Length > 0)) Then
                         seq2str += " -> "
                     End If
                 Else

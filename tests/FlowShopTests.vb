@@ -27,7 +27,7 @@ Public Class FlowShopTests
     End Sub
 
     Private Shared Sub Approaches(ByVal d As Driver)
-        d.Click(d.form.ToolStripButton9)
+        d.Click(d.form.FSnormButton)
         d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
         d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
         d.Click(d.form.FSmixButton)
@@ -71,12 +71,12 @@ Public Class FlowShopTests
         Driver.Run("Flow Shop", "Makespan", Shop({"M1", "M2"}, {"J1", "J2"}),
                    Sub(d)
                        Fill(d, {{5, 1}, {1, 5}}, {{0, 0}, {0, 0}})
-                       d.Click(d.form.ToolStripButton9)
+                       d.Click(d.form.FSnormButton)
                        Assert.Equal(New Double() {11, 0}, d.Last())
                        d.Click(d.form.FS_ReorderJobButton)
                        d.form.FlowShopSeqenceView.Rows(1).Cells(0).Value = 1
                        d.Click(d.form.FS_UpdateButton)
-                       d.Click(d.form.ToolStripButton9)
+                       d.Click(d.form.FSnormButton)
                        Assert.Equal(New Double() {7, 0}, d.Last())
                        Assert.Contains("[ J2 -> J1 ]", d.form.OutputBox.Text)
                    End Sub)
@@ -112,7 +112,7 @@ Public Class FlowShopTests
                    Sub(d)
                        Fill(d, {{2, 3}}, {{1, 1}})
                        d.form.DataSet1.FlowShopMean.Rows(0)(2) = DBNull.Value
-                       d.Click(d.form.ToolStripButton9)
+                       d.Click(d.form.FSnormButton)
                        Assert.Equal(New String() {"Input data is incomplete."}, d.messages)
                        Assert.Empty(d.Results())
                    End Sub)

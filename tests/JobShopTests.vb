@@ -28,10 +28,10 @@ Public Class JobShopTests
     End Sub
 
     Private Shared Sub Approaches(ByVal d As Driver)
-        d.Click(d.form.ToolStripButton7)
+        d.Click(d.form.JSnormButton)
         d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
         d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
-        d.Click(d.form.ToolStripButton1)
+        d.Click(d.form.JSmixButton)
         ' The normal approximation takes the two last completions, which share their starts, as
         ' independent: its variance is 19 % below the true one, so the simulation runs long
         ' enough to stay within 20 %.
@@ -39,7 +39,7 @@ Public Class JobShopTests
                                              f.NumericUpDown1.Value = 100000
                                              f.OK_Button.PerformClick()
                                          End Sub)
-        d.Click(d.form.ToolStripButton4)
+        d.Click(d.form.JSsimButton)
     End Sub
 
     <Fact>
@@ -60,7 +60,7 @@ Public Class JobShopTests
                        d.form.JS_SequenceView.Rows(1).Cells(0).Value = 1
                        d.Click(d.form.JS_UpdateButton)
                        Assert.Equal("J1", d.form.DataSet1.JobShopSequences.Rows(1)(1))
-                       d.Click(d.form.ToolStripButton7)
+                       d.Click(d.form.JSnormButton)
                        Assert.InRange(d.Last()(0), 7.9, 8.5)
                        Assert.Contains("[ M2: J1 -> J2 ]", d.form.OutputBox.Text)
                    End Sub)
@@ -84,7 +84,7 @@ Public Class JobShopTests
                        Shop(d, {"J1"}, {"J1"}, {"M1", "M2"}, {})
                        d.form.DataSet1.JobShopDistribution.Rows(1)(1) = ""
                        d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
-                       d.Click(d.form.ToolStripButton4)
+                       d.Click(d.form.JSsimButton)
                        Assert.Equal(New String() {"Some processing time distributions are not specified." & vbCrLf & " Please confirm to assume zero processing time."}, d.messages)
                        Assert.InRange(d.Last()(0), 1.95, 2.05)
                    End Sub)
@@ -112,7 +112,7 @@ Public Class JobShopTests
         Driver.Run("Job Shop", "Makespan",
                    Sub(d)
                        Shop(d, {"J1", "J2"}, {"J2", "J1"}, {"M1", "M3"}, {"M2", "M1"})
-                       d.Click(d.form.ToolStripButton7)
+                       d.Click(d.form.JSnormButton)
                        Assert.Equal(New String() {"Input data is incomplete or invalid."}, d.messages)
                        Assert.Empty(d.Results())
                    End Sub)

@@ -30,14 +30,14 @@ Public Class ParallelMachineTests
                    Sub(d)
                        Assign(d)
                        Assert.Equal("Machine 1,J1,J2,;Machine 2,J3,,", Sequences(d))
-                       d.Click(d.form.ToolStripButton3)
+                       d.Click(d.form.PMnormButton)
                        Assert.Equal(New Double() {15, 7}, d.Last())
                        d.form.PM_SequencesView.CurrentCell = d.form.PM_SequencesView.Rows(0).Cells(0)
                        d.Click(d.form.PM_ReorderButton)
                        d.form.ParallelMachineSequenceView.Rows(1).Cells(0).Value = 1
                        d.Click(d.form.PM_UpdateButton)
                        Assert.Equal("Machine 1,J2,J1,;Machine 2,J3,,", Sequences(d))
-                       d.Click(d.form.ToolStripButton3)
+                       d.Click(d.form.PMnormButton)
                        Assert.Equal(New Double() {17, 7}, d.Last())
                        ' With no current machine row Reorder does nothing; a reorder begun in the job
                        ' shop writes back the one still open here.
@@ -63,7 +63,7 @@ Public Class ParallelMachineTests
         Driver.Run("Parallel Machine", "Makespan",
                    Sub(d)
                        Assign(d)
-                       d.Click(d.form.ToolStripButton3)
+                       d.Click(d.form.PMnormButton)
                        d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
                        d.Click(d.form.PMmixButton)
                        d.Expect(Of ScEvaM2.ValueDialog)(Sub(f) f.OK_Button.PerformClick())
@@ -101,7 +101,7 @@ Public Class ParallelMachineTests
         Driver.Run("Parallel Machine", "Makespan",
                    Sub(d)
                        d.form.DataSet1.ParallelMachine.Rows.Add("J1", 3, 1)
-                       d.Click(d.form.ToolStripButton3)
+                       d.Click(d.form.PMnormButton)
                        Assert.Equal(New String() {"Input data is incomplete."}, d.messages)
                        Assert.Empty(d.Results())
                    End Sub)

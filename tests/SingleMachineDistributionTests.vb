@@ -76,7 +76,7 @@ Public Class SingleMachineDistributionTests
                                                                             Driver.TypeRow(f.DataGridView1, "2", "0.5")
                                                                             Driver.TypeRow(f.DataGridView1, "3", "1")
                                                                             f.DataGridView1.CurrentCell = f.DataGridView1(0, 3)
-                                                                            f.Button3.PerformClick()
+                                                                            f.OK_Button.PerformClick()
                                                                         End Sub)
                        d.Expect(Of ScEvaM2.VerifyUpdateDialog)(Sub(f) f.Yes_Button.PerformClick())
                        d.DoubleClick(d.form.SingleMachineDataView, 7, 1)
