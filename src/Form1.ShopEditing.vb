@@ -51,13 +51,13 @@ Partial Public Class Form1
             ' Events raised before the grid is created are ignored.
             If .Created = False Then Exit Sub
             If e.RowIndex >= 0 And e.ColumnIndex = 1 Then
-                Dim colIndex As String = CStr(.Rows(e.RowIndex).Cells(1).Value)
+                Dim header As String = CStr(.Rows(e.RowIndex).Cells(1).Value)
                 ' Str puts a leading space before a non-negative number, so job 3 becomes the
-                ' header "Job 3". Any lookup built from these names must use Str the same way.
-                Dim newR As String = "Job" & Str(.Rows(e.RowIndex).Cells(2).Value)
-                Me.updateColumnHeader(newR, colIndex, FlowShopMeanView)
-                Me.updateColumnHeader(newR, colIndex, FlowShopVarianceView)
-                Me.updateColumnHeader(newR, colIndex, FlowShopDistributionView)
+                ' column "Job 3". Any lookup built from these names must use Str the same way.
+                Dim jobColumn As String = "Job" & Str(.Rows(e.RowIndex).Cells(2).Value)
+                Me.updateColumnHeader(jobColumn, header, FlowShopMeanView)
+                Me.updateColumnHeader(jobColumn, header, FlowShopVarianceView)
+                Me.updateColumnHeader(jobColumn, header, FlowShopDistributionView)
             End If
         End With
     End Sub
@@ -240,12 +240,12 @@ Partial Public Class Form1
     Private Sub JS_JobRoutingsView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles JS_JobRoutingsView.CellValueChanged
         If JS_JobRoutingsView.Created = False Or JS_JobRoutingsView.Focused = False Then Exit Sub
         If e.RowIndex >= 0 And e.ColumnIndex = 1 Then
-            Dim sender2 As DataGridView = CType(sender, DataGridView)
-            Dim colIndex As String = CStr(sender2.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
-            Dim newR As String = "Job" & Str(sender2.Rows(e.RowIndex).Cells(0).Value)
-            Me.updateColumnHeader(newR, colIndex, JobShopMeanView)
-            Me.updateColumnHeader(newR, colIndex, JobShopVarianceView)
-            Me.updateColumnHeader(newR, colIndex, JobShopDistributionView)
+            Dim view As DataGridView = CType(sender, DataGridView)
+            Dim header As String = CStr(view.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+            Dim jobColumn As String = "Job" & Str(view.Rows(e.RowIndex).Cells(0).Value)
+            Me.updateColumnHeader(jobColumn, header, JobShopMeanView)
+            Me.updateColumnHeader(jobColumn, header, JobShopVarianceView)
+            Me.updateColumnHeader(jobColumn, header, JobShopDistributionView)
         End If
     End Sub
     Private Sub JS_JobRoutingsView_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles JS_JobRoutingsView.RowsRemoved
